@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tabMain As System.Windows.Forms.TabControl
+    Friend WithEvents tabMIDI As System.Windows.Forms.TabPage
+    Friend WithEvents tabPatches As System.Windows.Forms.TabPage
+    Friend WithEvents tabBanks As System.Windows.Forms.TabPage
+    Friend WithEvents tabEffects As System.Windows.Forms.TabPage
+    Friend WithEvents tabPedals As System.Windows.Forms.TabPage
+    Friend WithEvents tabCustom As System.Windows.Forms.TabPage
+    Friend WithEvents tabOther As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents spnWaitAfterPC As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chkFxShiftOffAfterPC As System.Windows.Forms.CheckBox
+    Friend WithEvents grpBacktracking As System.Windows.Forms.GroupBox
+    Friend WithEvents chkBacktrackBank As System.Windows.Forms.CheckBox
+    Friend WithEvents chkBacktrackFx As System.Windows.Forms.CheckBox
+    Friend WithEvents chkBacktrackOn As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lstTapCount As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lstTapFsw As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents spnMidiLSB As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chkMidiMSB As System.Windows.Forms.CheckBox
+    Friend WithEvents spnMidiMSB As System.Windows.Forms.NumericUpDown
+    Friend WithEvents spnMidiChan As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents spnMidiPC As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents labPatch As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents scrPatch As System.Windows.Forms.HScrollBar
+    Friend WithEvents chkMidiLSB As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPatchF9 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPatchF8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPatchF7 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPatchF6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPatchF5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPatchF4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPatchF3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPatchF2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPatchF1 As System.Windows.Forms.CheckBox
+    Friend WithEvents grpMeGroups As System.Windows.Forms.GroupBox
+    Friend WithEvents chkMeGroup4 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMeGroup3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMeGroup2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMeGroup1 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,762 @@
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    ' Set to true only after initializing form
+    Private bSetData As Boolean = False
+    Private strFileNow As String = ""
+    ''' <summary>
+    ''' Upper bound 1 gives two entries, one per pedal, indexed 0 or 1 by optPedal1/optPedal2.
+    ''' </summary>
+    Private PedalFullRange(1) As Boolean
+
+    ' Load default settings
+    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim strVer As String
+
+        Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(Application.ExecutablePath)
+
+        bSetData = False
+        LoadLists()
+        LoadDefaults()
+        ShowSettings()
+        ' Each Display routine ends by setting bSetData to True, so the control events raised
+        ' inside ShowSettings can already write and mark the settings dirty. For that reason dirty
+        ' is cleared only after ShowSettings returns.
+        bSettingsDirty = False
+        ' Enable control from here on
+        bSetData = True
+
+        ' Data(0) and Data(1) are set by LoadDefaults, so the warning appears once for each
+        ' version/revision pair stored in ShowBeta.
+        strVer = Data(0).ToString & Data(1).ToString
+        If My.Settings.ShowBeta <> strVer Then
+            My.Settings.ShowBeta = strVer
+            MessageBox.Show("This software is still in beta and has not been fully tested." & vbLf & vbLf & "Please report any problems to info@support.example", "WARNING", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+
+    End Sub
+
+    ' Populate dropdowns
+    Private Sub LoadLists()
+        Dim intLoop As Integer
+
+        ' Tap footswitches
+        For intLoop = 0 To 9
+            If intLoop < 5 Then
+                lstTapFsw.Items.Add("Footswitch #" & (intLoop + 1).ToString)
+            Else
+                lstTapFsw.Items.Add("Shifted Fsw #" & (intLoop - 4).ToString)
+            End If
+            If intLoop = 0 Then
+                lstTapCount.Items.Add("(Off)")
+            ElseIf intLoop = 1 Then
+                lstTapCount.Items.Add("1 press")
+            Else
+                lstTapCount.Items.Add(intLoop.ToString & " presses")
+            End If
+        Next
+        lstTapFsw.SelectedIndex = 4
+        lstTapCount.SelectedIndex = 2
+
+        ' AxeFx type
+        lstAxeFxModel.Items.Add("Axe-FX II")
+        lstAxeFxModel.Items.Add("Axe-FX II XL")
+        lstAxeFxModel.Items.Add("Axe-FX II XL+")
+        lstAxeFxModel.SelectedIndex = 0
+
+        ' MFC
+        lstMfcVersion.Items.Add("MFC v1.1")
+        lstMfcVersion.Items.Add("MFC v1.5")
+        lstMfcVersion.Items.Add("MFC v2.1")
+        lstMfcVersion.Items.Add("MFC v2.2")
+        ' The item order matters: the change handler treats index 1 (v1.5) as the limited version,
+        ' indexes 2 and 3 as Axe-Fx capable, and only index 3 as having library and bank messages.
+        lstMfcVersion.SelectedIndex = 3
+    End Sub
+
+    ' Default MFC settings
+    Private Sub LoadDefaults()
+        Dim intLoop As Integer
+
+        ' General
+        Data(0) = 1 ' Version number
+        Data(1) = 1 ' Revision number
+        Data(2) = 0 ' Midi Channel
+        Data(3) = 0 ' Midi Bank MSB (bit7 = disable)
+        Data(4) = dBankRelay0 ' Midi Bank LSB (bit7 = disable)
+
+        ' Patches
+        For intLoop = 0 To 124
+            ' The default program number for patch n is n, for 125 patches (0 to 124).
+            Data(5 + intLoop) = intLoop ' Patch numbers
+            Data(dPatchFx1 + intLoop) = 0 ' Patch effects
+        Next intLoop
+
+        ' Relays
+        Data(dBankRelay0) = Convert.ToByte("11110000", 2) ' All relays off
+        Data(256) = Convert.ToByte("11110000", 2) ' Not used
+        Data(257) = Convert.ToByte("11110001", 2) ' All relays latch off no bank
+        Data(258) = Convert.ToByte("11110010", 2) ' All relays latch on no bank
+        Data(259) = Convert.ToByte("11110011", 2) ' All relays pulse
+
+        ' Banks of 4 footswitches
+        For intLoop = 5 To 24
+            Data(dBankRelay0 + intLoop) = 0 ' Footswitch relays
+        Next intLoop
+
+        ' Effects
+        Data(dCcFx0) = 25 ' Effect CC ON/OFF
+        Data(281) = 0 ' Effect CC Off
+        Data(282) = 127 ' Effect CC On
+        Data(283) = dBankRelay0 ' Effect Relays Off
+        Data(284) = 0 ' Effect Library Off
+        Data(285) = 0 ' Effect Library On
+
+        Data(286) = 26 ' Effect CC ON/OFF
+        Data(287) = 0 ' Effect CC Off
+        Data(288) = 127 ' Effect CC On
+        Data(289) = dBankRelay0 ' Effect Relays Off
+        Data(290) = 0 ' Effect Library Off
+        Data(291) = 0 ' Effect Library On
+
+        Data(292) = 36 ' Effect CC ON/OFF
+        Data(293) = 127 ' Effect CC Off
+        Data(294) = 0 ' Effect CC On
+        Data(295) = dBankRelay0 ' Effect Relays Off
+        Data(296) = 0 ' Effect Library Off
+        Data(297) = 0 ' Effect Library On
+
+        Data(298) = 29 ' Effect CC ON/OFF
+        Data(299) = dBankRelay0 ' Effect Relays OFF
+        Data(300) = 0 ' Effect Library Off
+        Data(301) = 28 ' Effect CC Off
+        Data(302) = 0 ' Effect CC On
+        Data(303) = 127 ' Effect Library On
+
+        Data(304) = 18 ' Effect CC ON/OFF
+        Data(305) = 0 ' Effect CC Off
+        Data(306) = 127 ' Effect CC On
+        Data(307) = dBankRelay0 ' Effect Relays Off
+        Data(308) = 0 ' Effect Library Off
+        Data(309) = 0 ' Effect Library On
+
+        Data(310) = 113 ' Effect CC ON/OFF
+        Data(311) = 0 ' Effect CC Off
+        Data(312) = 127 ' Effect CC On
+        Data(313) = dBankRelay0 ' Effect Relays Off
+        Data(314) = 0 ' Effect Library Off
+        Data(315) = 0 ' Effect Library On
+
+        Data(316) = 27 ' Effect CC ON/OFF
+        Data(317) = 0 ' Effect CC Off
+        Data(318) = 127 ' Effect CC On
+        Data(319) = dBankRelay0 ' Effect Relays Off
+        Data(320) = 0 ' Effect Library Off
+        Data(321) = 0 ' Effect Library On
+
+        Data(322) = 50 ' Effect CC ON/OFF
+        Data(323) = 0 ' Effect CC Off
+        Data(324) = 127 ' Effect CC On
+        Data(325) = dBankRelay0 ' Effect Relays Off
+        Data(326) = 0 ' Effect Library Off
+        Data(327) = 0 ' Effect Library On
+
+        Data(328) = 17 ' Effect CC ON/OFF
+        Data(329) = 127 ' Effect CC Off
+        Data(330) = 0 ' Effect CC On
+        Data(331) = dBankRelay0 ' Effect Relays Off
+        Data(332) = 0 ' Effect Library Off
+        Data(333) = 0 ' Effect Library On
+
+        Data(334) = bit6 ' Effect CC ON/OFF
+        Data(335) = dBankRelay0 ' Effect Relays Off
+        Data(336) = 127 ' Effect CC Off
+        Data(337) = 65 ' Effect CC On
+        Data(338) = 0 ' Effect Library Off
+        Data(339) = 127 ' Effect Library On
+
+        Data(340) = 29 ' Effect CC ON/OFF
+        Data(341) = dBankRelay0 ' Effect Relays Off
+        Data(342) = 127 ' Effect Library Off
+        Data(343) = 28 ' Effect CC Off
+        Data(344) = 0 ' Effect CC On
+        Data(345) = 127 ' Effect Library On
+
+        Data(346) = 69 ' Effect CC ON/OFF
+        Data(347) = 127 ' Effect CC Off
+        Data(348) = 0 ' Effect CC On
+        Data(349) = dBankRelay0 ' Effect Relays Off
+        Data(350) = 0 ' Effect Library Off
+        Data(351) = 0 ' Effect Library On
+
+        Data(352) = dBankRelay0 ' Effect user slot 11
+        Data(353) = 0
+        Data(354) = 0
+        Data(355) = dBankRelay0 ' Effect user slot 12
+        Data(356) = 0
+        Data(357) = 0
+
+        Data(dFxMomentary) = 0 ' Momentary effects mode
+        Data(dFxAfterPC) = Convert.ToByte("00001111", 2) ' Send all effects after PC change
+        Data(dFxPersist) = 0 ' No Persistent effects
+        Data(dTapFswNum) = &H5 ' TAP switch #5
+        Data(dTapFxCount) = &H2 ' TAP count 2 presses
+
+        Data(dMeGroupFx12) = 0 ' Effect groups
+        Data(364) = Convert.ToByte("00010000", 2) ' Effect groups
+        Data(365) = 0 ' Effect groups
+        Data(366) = Convert.ToByte("00100010", 2) ' Effect groups
+        Data(367) = Convert.ToByte("00010000", 2) ' Effect groups
+
+        Data(dPedalCcNum) = 7 ' Default pedal setup
+        Data(369) = 4
+        Data(dPedalAfterPC) = dBankRelay0
+        Data(371) = 0
+        Data(dPedalToeDead) = 5
+        Data(373) = 5
+        Data(dPedalHeelDead) = 5
+        Data(375) = 5
+        Data(dPedalPanicVal) = dBankRelay0
+        Data(377) = 0
+
+        Data(dCustomCcNum) = 16 ' Default custom messages
+        Data(379) = 16
+        Data(dCustomCcVal0) = 56
+        Data(381) = bit6
+        Data(382) = &H8
+        Data(383) = 0
+        Data(384) = 30
+        Data(385) = 38
+        Data(386) = 43
+        Data(387) = 51
+        Data(388) = 68
+        Data(389) = 76
+        Data(390) = 81
+        Data(391) = 89
+        Data(392) = 94
+        Data(393) = 102
+
+        Data(dFlags11) = Convert.ToByte("10110011", 2)
+        ' "11000000" + 3 = 195: bit7 tuner on, bit6 tempo on, model code 3.
+        Data(dFlagsAxeFX) = Convert.ToByte("11000000", 2) + &H3 ' Axe-Fx tuner on, tempo on, model II
+        Data(dWaitAfterPC) = 10
+
+        ' Banks of 4 footswitches
+        For intLoop = 0 To 24
+            Data(dBankMidi0 + intLoop) = 0 ' Footswitch bank MIDI message
+        Next intLoop
+
+        ' MsgData holds 255 bytes and MsgSize holds 15 entries. Both are cleared to zero.
+        For intLoop = 0 To 254
+            MsgData(intLoop) = 0
+        Next intLoop
+        For intLoop = 0 To 14
+            MsgSize(intLoop) = 0
+        Next intLoop
+
+        ' Full range
+        PedalFullRange(0) = False
+        PedalFullRange(1) = False
+
+    End Sub
+
+
+    ' Change MFC version
+    Private Sub lstMfcVersion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstMfcVersion.SelectedIndexChanged
+        Dim intVer As Integer
+
+        intVer = sender.SelectedIndex
+        ' Axe Fx
+        grpAxeFx.Visible = (intVer = 2) Or (intVer = 3)
+        grpBankMsg.Visible = (intVer = 3)
+        butLibrary.Visible = (intVer = 3)
+        ' Backtracking
+        grpBacktracking.Visible = (intVer <> 1)
+        ' Banks
+        pnlBanks.Visible = (intVer <> 1)
+        tabBanks.BackColor = IIf(intVer = 1, SystemColors.Control, SystemColors.Window)
+
+        ' Custom
+        pnlCustom.Visible = (intVer <> 1)
+        tabCustom.BackColor = IIf(intVer = 1, SystemColors.Control, SystemColors.Window)
+
+        ' Pedal
+        pnlPedalPanic.Visible = (intVer <> 1)
+
+        ' Effects
+        grpMeGroups.Visible = (intVer <> 1) And (scrEffect.Value <= 8 Or scrEffect.Value = 10)
+        chkEffectCCbRelays.Visible = (intVer <> 1)
+        ' A hidden option is also unchecked, so its state does not stay set under a version
+        ' without it.
+        If Not chkEffectCCbRelays.Visible Then chkEffectCCbRelays.Checked = False
+
+        chkEffectLibrary.Visible = (intVer = 3)
+        If Not chkEffectLibrary.Visible Then chkEffectLibrary.Checked = False
+        chkCustomLibrary.Visible = (intVer = 3)
+        If Not chkCustomLibrary.Visible Then chkCustomLibrary.Checked = False
+
+    End Sub
+
+    ' Initial settings display
+    Private Sub ShowSettings()
+        bSetData = False
+
+        ' The selectors are reset before the Display calls because each Display routine reads the
+        ' current selector to choose which bytes to show.
+        scrPatch.Value = 0
+        scrBank.Value = 0
+        scrEffect.Value = 0
+        chkEffectOffRelays.Checked = True
+        chkEffectOnRelays.Checked = False
+        optPedal1.Checked = True
+        optPedal2.Checked = False
+        optCustomMsgA.Checked = True
+        optCustomMsgB.Checked = False
+        scrCustomRelay.Value = 0
+        lstTapFsw.SelectedIndex = 0
+        lstTapCount.SelectedIndex = 0
+        lstAxeFxModel.SelectedIndex = 0
+
+
+        ' Midi
+        spnMidiChan.Value = Data(2) + 1
+        chkMidiMSB.Checked = Data(3) < bit7
+        If chkMidiMSB.Checked Then spnMidiMSB.Value = Data(3)
+        chkMidiLSB.Checked = Data(4) < bit7
+        If chkMidiLSB.Checked Then spnMidiLSB.Value = Data(4)
+
+        ' Patch
+        DisplayPatch()
+
+        ' Bank
+        DisplayBank()
+
+        ' Effect
+        DisplayEffect()
+
+        ' Pedal
+        DisplayPedals()
+
+        ' Custom
+        DisplayCustom()
+
+        ' Other
+        DisplayOther()
+
+    End Sub
+
+    ' Display patch settings
+    Private Sub DisplayPatch()
+        Dim intPtNum As Integer
+        intPtNum = scrPatch.Value
+
+        bSetData = False
+        spnMidiPC.Value = Data(5 + intPtNum) And bit0to6
+        chkPatchF1.Checked = ((Data(dPatchFx1 + intPtNum) And Convert.ToByte("00000001", 2)) <> 0)
+        chkPatchF2.Checked = ((Data(dPatchFx1 + intPtNum) And Convert.ToByte("00000010", 2)) <> 0)
+        chkPatchF3.Checked = ((Data(dPatchFx1 + intPtNum) And Convert.ToByte("00000100", 2)) <> 0)
+        chkPatchF4.Checked = ((Data(dPatchFx1 + intPtNum) And Convert.ToByte("00001000", 2)) <> 0)
+        chkPatchF5.Checked = ((Data(dPatchFx1 + intPtNum) And Convert.ToByte("00010000", 2)) <> 0)
+        chkPatchF6.Checked = ((Data(dPatchFx1 + intPtNum) And bit5) <> 0)
+        chkPatchF7.Checked = ((Data(dPatchFx1 + intPtNum) And bit6) <> 0)
+        chkPatchF8.Checked = ((Data(dPatchFx1 + intPtNum) And bit7) <> 0)
+        ' The patch's program byte keeps its program number in bits 0-6, and bit7 is the effect 9
+        ' flag. Bits 0-7 of the dPatchFx1 byte are effects 1 to 8.
+        chkPatchF9.Checked = ((Data(5 + intPtNum) And bit7) <> 0)
+        bSetData = True
+    End Sub
+    ' Display bank settings
+    Private Sub DisplayBank()
+        Dim bytVal As Byte
+
+        ' Bank's footswitch relays
+        bytVal = Data(dBankRelay0 + scrBank.Value)
+        bSetData = False
+
+        ' Relay byte layout: the high nibble bit for relay k (bit 4 + k - 1) means the relay is
+        ' changed, and when it is clear the relay is not changed (NC). The low nibble bit k - 1
+        ' then picks on (1) or off (0). For example, "11110000" sets all four relays off, and
+        ' "00100010" sets relay 2 on and leaves the others unchanged.
+        optBankRelay1NC.Checked = (bytVal And Convert.ToByte("00010000", 2)) = 0
+        optBankRelay1Off.Checked = ((bytVal And Convert.ToByte("00010000", 2)) <> 0) And ((bytVal And Convert.ToByte("00000001", 2)) = 0)
+        optBankRelay1On.Checked = ((bytVal And Convert.ToByte("00010000", 2)) <> 0) And ((bytVal And Convert.ToByte("00000001", 2)) <> 0)
+        optBankRelay2NC.Checked = (bytVal And bit5) = 0
+        optBankRelay2Off.Checked = ((bytVal And bit5) <> 0) And ((bytVal And Convert.ToByte("00000010", 2)) = 0)
+        optBankRelay2On.Checked = ((bytVal And bit5) <> 0) And ((bytVal And Convert.ToByte("00000010", 2)) <> 0)
+        optBankRelay3NC.Checked = (bytVal And bit6) = 0
+        optBankRelay3Off.Checked = ((bytVal And bit6) <> 0) And ((bytVal And Convert.ToByte("00000100", 2)) = 0)
+        optBankRelay3On.Checked = ((bytVal And bit6) <> 0) And ((bytVal And Convert.ToByte("00000100", 2)) <> 0)
+        optBankRelay4NC.Checked = (bytVal And bit7) = 0
+        optBankRelay4Off.Checked = ((bytVal And bit7) <> 0) And ((bytVal And Convert.ToByte("00001000", 2)) = 0)
+        optBankRelay4On.Checked = ((bytVal And bit7) <> 0) And ((bytVal And Convert.ToByte("00001000", 2)) <> 0)
+
+        ' Bank's MIDI message
+        bytVal = Data(dBankMidi0 + scrBank.Value)
+        ' The low nibble is library 1 and the high nibble is library 2. A nibble of zero reads as
+        ' unchecked, so library value 0 cannot be shown.
+        chkBankLib1.Checked = (bytVal And bit0to3)
+        If chkBankLib1.Checked Then spnBankLib1.Value = (bytVal And bit0to3)
+        chkBankLib2.Checked = (bytVal And bit4to7)
+        If chkBankLib2.Checked Then SpnBankLib2.Value = (bytVal And bit4to7) >> 4
+        bSetData = True
+    End Sub
+    ''' <summary>
+    ''' Each effect owns six bytes from dCcFx0 + Effect * 6: +0 CC A number, +1 A off, +2 A on, +3
+    ''' CC B number, +4 B off or relays-off byte, +5 B on or relays-on byte. For example, effect 3
+    ''' starts 18 bytes after dCcFx0. A byte below bit7 is an active value.
+    ''' </summary>
+    Private Sub DisplayEffect()
+        Dim Effect As Byte
+        Effect = scrEffect.Value
+        bSetData = False
+
+        ' Effect CC A
+        chkEffectCCaNum.Checked = Data(dCcFx0 + (Effect * 6)) < bit7
+        If chkEffectCCaNum.Checked Then
+            spnEffectCCaNum.Value = Data(dCcFx0 + (Effect * 6))
+            chkEffectCCaOff.Checked = Data(dCcFx0 + (Effect * 6) + 1) < bit7
+            If chkEffectCCaOff.Checked Then spnEffectCCaOff.Value = Data(dCcFx0 + (Effect * 6) + 1)
+            chkEffectCCaOn.Checked = Data(dCcFx0 + (Effect * 6) + 2) < bit7
+            If chkEffectCCaOn.Checked Then spnEffectCCaOn.Value = Data(dCcFx0 + (Effect * 6) + 2)
+        End If
+
+        ' Effect Library A
+        chkEffectLibrary.Checked = Data(dCcFx0 + (Effect * 6)) = bit7 + 1
+        If chkEffectLibrary.Checked Then
+            chkEffectCCaOff.Checked = Data(dCcFx0 + (Effect * 6) + 1) > 0
+            If chkEffectCCaOff.Checked Then spnEffectLibOff.Value = Data(dCcFx0 + (Effect * 6) + 1) And bit0to3
+            chkEffectCCaOn.Checked = Data(dCcFx0 + (Effect * 6) + 2) > 0
+            If chkEffectCCaOn.Checked Then spnEffectLibOn.Value = Data(dCcFx0 + (Effect * 6) + 2) And bit0to3
+        End If
+
+        'Effect CCB
+        chkEffectCCbNum.Checked = Data(dCcFx0 + (Effect * 6) + 3) < bit7
+        If chkEffectCCbNum.Checked Then
+            spnEffectCCbNum.Value = Data(dCcFx0 + (Effect * 6) + 3)
+            chkEffectCCbOff.Checked = Data(dCcFx0 + (Effect * 6) + 4) < bit7
+            If chkEffectCCbOff.Checked Then spnEffectCCbOff.Value = Data(dCcFx0 + (Effect * 6) + 4)
+            chkEffectCCbOn.Checked = Data(dCcFx0 + (Effect * 6) + 5) < bit7
+            If chkEffectCCbOn.Checked Then spnEffectCCbOn.Value = Data(dCcFx0 + (Effect * 6) + 5)
+        End If
+        ' Relay mode is marked by the CC B number being exactly bit7. Bytes +4 and +5 then hold
+        ' relay bytes instead of CC values.
+        chkEffectCCbRelays.Checked = Data(dCcFx0 + (Effect * 6) + 3) = bit7
+        If chkEffectCCbRelays.Checked Then
+            ShowEffectRelays()
+        End If
+
+        ' Effect modes
+        Select Case Effect
+            Case 0 To 7
+                ' Effects 0 to 7 each own bit Effect of dFxMomentary, dFxAfterPC and dFxPersist. A
+                ' nonzero And result reads as checked.
+                chkEffectMomentary.Checked = Data(dFxMomentary) And (2 ^ Effect)
+                chkEffectSendAfterPC.Checked = Data(dFxAfterPC) And (2 ^ Effect)
+                chkEffectPersistent.Checked = Data(dFxPersist) And (2 ^ Effect)
+                ' Effect group nibbles hold two effects per byte: effect n uses byte dMeGroupFx12
+                ' + n \ 2, the low nibble for even n and the high nibble for odd n. For example,
+                ' effect 5 uses the high nibble of the third byte.
+                ShowMeGroups(Data(dMeGroupFx12 + (Effect \ 2)), Effect Mod 2)
+            Case 8
+                ' Effect 8 has no bit in the three per-effect mode bytes, so its modes sit in
+                ' dFlags11: bit2 momentary, bit1 send after PC, bit3 persistent.
+                chkEffectMomentary.Checked = Data(dFlags11) And bit2
+                chkEffectSendAfterPC.Checked = Data(dFlags11) And bit1
+                chkEffectPersistent.Checked = Data(dFlags11) And bit3
+                ' Effect 8 shares byte 367 with effect 10, taking its low nibble. Effect 9 has no
+                ' mode flags and no groups.
+                ShowMeGroups(Data(367), 0)
+            Case 10
+                ShowMeGroups(Data(367), 1)
+        End Select
+
+        bSetData = True
+
+    End Sub
+
+    ' Show effect's relays for CC
+    Private Sub ShowEffectRelays()
+        Dim bytValue As Integer
+        Dim bKeep As Boolean
+        Dim Effect As Byte
+
+        Effect = scrEffect.Value
+        ' The caller's bSetData state is saved and restored, not forced to True, because
+        ' DisplayEffect calls this routine while writes are disabled.
+        bKeep = bSetData
+        bSetData = False
+        If chkEffectOffRelays.Checked Then
+            bytValue = Data(dCcFx0 + (Effect * 6) + 4)
+        Else
+            bytValue = Data(dCcFx0 + (Effect * 6) + 5)
+        End If
+        optEffectRelay1NC.Checked = (bytValue And bit4) = 0
+        optEffectRelay1Off.Checked = ((bytValue And bit4) <> 0) And ((bytValue And bit0) = 0)
+        optEffectRelay1On.Checked = ((bytValue And bit4) <> 0) And ((bytValue And bit0) <> 0)
+        optEffectRelay2NC.Checked = (bytValue And bit5) = 0
+        optEffectRelay2Off.Checked = ((bytValue And bit5) <> 0) And ((bytValue And bit1) = 0)
+        optEffectRelay2On.Checked = ((bytValue And bit5) <> 0) And ((bytValue And bit1) <> 0)
+        optEffectRelay3NC.Checked = (bytValue And bit6) = 0
+        optEffectRelay3Off.Checked = ((bytValue And bit6) <> 0) And ((bytValue And bit2) = 0)
+        optEffectRelay3On.Checked = ((bytValue And bit6) <> 0) And ((bytValue And bit2) <> 0)
+        optEffectRelay4NC.Checked = (bytValue And bit7) = 0
+        optEffectRelay4Off.Checked = ((bytValue And bit7) <> 0) And ((bytValue And bit3) = 0)
+        optEffectRelay4On.Checked = ((bytValue And bit7) <> 0) And ((bytValue And bit3) <> 0)
+        bSetData = bKeep
+    End Sub
+
+
+    ' Show effect's groups
+    Private Sub ShowMeGroups(intData As Byte, Nib As Integer)
+        Dim bytValue As Byte
+        Dim bKeep As Boolean
+
+        ' The caller's bSetData state is kept and restored here for the same reason as in
+        ' ShowEffectRelays.
+        bKeep = bSetData
+        bSetData = False
+        If Nib = 0 Then
+            bytValue = intData And dBankRelay0
+        Else
+            bytValue = intData >> 4
+        End If
+        chkMeGroup1.Checked = (bytValue And bit0)
+        chkMeGroup2.Checked = (bytValue And bit1)
+        chkMeGroup3.Checked = (bytValue And bit2)
+        chkMeGroup4.Checked = (bytValue And bit3)
+        bSetData = bKeep
+    End Sub
+
+    ' Display pedal settings
+    Private Sub DisplayPedals()
+        Dim intPedal As Integer
+
+        intPedal = IIf(optPedal1.Checked, 0, 1)
+        bSetData = False
+
+        ' Each pedal field is a pair of adjacent bytes, with pedal 1 at +0 and pedal 2 at +1.
+        chkPedalCcNum.Checked = Data(dPedalCcNum + intPedal) < bit7
+        If chkPedalCcNum.Checked Then
+            spnPedalCcNum.Value = Data(dPedalCcNum + intPedal)
+        End If
+        ' The value &HFE is a separate mode: it checks the option button, and the spinner is
+        ' loaded only for values below bit7.
+        chkPedalSendCcAfterPC.Checked = Data(dPedalAfterPC + intPedal) < bit7 Or Data(dPedalAfterPC + intPedal) = &HFE
+        If chkPedalSendCcAfterPC.Checked And (Data(dPedalAfterPC + intPedal) < bit7) Then
+            spnPedalSendCcAfterPC.Value = Data(dPedalAfterPC + intPedal)
+        End If
+        optPedalSendCcAfterPC.Checked = Data(dPedalAfterPC + intPedal) = &HFE
+
+        ' Deadband zones
+        If Data(dPedalToeDead + intPedal) <= &H19 Then spnPedalDeadToe.Value = Data(dPedalToeDead + intPedal)
+        If Data(dPedalHeelDead + intPedal) <= &H19 Then spnPedalDeadHeel.Value = Data(dPedalHeelDead + intPedal)
+
+        chkPedalCcDisable.Checked = Data(dPedalPanicVal + intPedal) < bit7
+        If chkPedalCcDisable.Checked Then spnPedalCcDisable.Value = Data(dPedalPanicVal + intPedal)
+
+        ' Full range
+        chkPedalFullRange.Checked = PedalFullRange(intPedal)
+
+        bSetData = True
+    End Sub
+
+    ' Display custom message settings
+    Private Sub DisplayCustom()
+        Dim intMsg As Integer
+
+        intMsg = IIf(optCustomMsgA.Checked, 0, 1)
+        bSetData = False
+
+        ' Messages A and B are interleaved, with A at even offsets and B at the next byte. Their
+        ' six values sit at 382/383 through 392/393.
+        chkCustomCcNum.Checked = Data(dCustomCcNum + intMsg) < bit7
+        If chkCustomCcNum.Checked Then
+            spnCustomCcNum.Value = Data(dCustomCcNum + intMsg)
+            chkCustomOff.Checked = Data(dCustomCcVal0 + intMsg) < bit7
+            If chkCustomOff.Checked Then spnCustomOff.Value = Data(dCustomCcVal0 + intMsg)
+            chkCustom1.Checked = Data(382 + intMsg) < bit7
+            If chkCustom1.Checked Then spnCustom1.Value = Data(382 + intMsg)
+            chkCustom2.Checked = Data(384 + intMsg) < bit7
+            If chkCustom2.Checked Then spnCustom2.Value = Data(384 + intMsg)
+            chkCustom3.Checked = Data(386 + intMsg) < bit7
+            If chkCustom3.Checked Then spnCustom3.Value = Data(386 + intMsg)
+            chkCustom4.Checked = Data(388 + intMsg) < bit7
+            If chkCustom4.Checked Then spnCustom4.Value = Data(388 + intMsg)
+            chkCustom5.Checked = Data(390 + intMsg) < bit7
+            If chkCustom5.Checked Then spnCustom5.Value = Data(390 + intMsg)
+            chkCustom6.Checked = Data(392 + intMsg) < bit7
+            If chkCustom6.Checked Then spnCustom6.Value = Data(392 + intMsg)
+        End If
+
+        ' dFlags11 layout: bit0 effects off after PC, bits 1-3 effect 8 modes, bit4 backtracking
+        ' on, bit5 backtrack effects, bit6 backtrack bank, bit7 custom last. For example, the
+        ' default "10110011" sets bits 0, 1, 4, 5 and 7.
+        chkCustomLast.Checked = (Data(dFlags11) And bit7) <> 0
+
+        ' Library mode exists only for message A (number = bit7 + 1), and relay mode only for
+        ' message B (Data(379) = bit7).
+        If intMsg = 0 Then
+            chkCustomLibrary.Checked = Data(dCustomCcNum) = bit7 + 1
+            If chkCustomLibrary.Checked Then
+                chkCustomOff.Checked = Data(dCustomCcVal0 + intMsg) > 0
+                If chkCustomOff.Checked Then spnCustLibOff.Value = Data(dCustomCcVal0) And bit0to3
+                chkCustom1.Checked = Data(382 + intMsg) > 0
+                If chkCustom1.Checked Then spnCustLib1.Value = Data(382) And bit0to3
+                chkCustom2.Checked = Data(384 + intMsg) > 0
+                If chkCustom2.Checked Then spnCustLib2.Value = Data(384) And bit0to3
+                chkCustom3.Checked = Data(386 + intMsg) > 0
+                If chkCustom3.Checked Then spnCustLib3.Value = Data(386) And bit0to3
+                chkCustom4.Checked = Data(388 + intMsg) > 0
+                If chkCustom4.Checked Then spnCustLib4.Value = Data(388) And bit0to3
+                chkCustom5.Checked = Data(390 + intMsg) > 0
+                If chkCustom5.Checked Then spnCustLib5.Value = Data(390) And bit0to3
+                chkCustom6.Checked = Data(392 + intMsg) > 0
+                If chkCustom6.Checked Then spnCustLib6.Value = Data(392) And bit0to3
+            End If
+
+        Else
+            chkCustomRelays.Checked = Data(379) = bit7
+            If chkCustomRelays.Checked Then
+                ShowCustomRelays()
+            End If
+        End If
+        bSetData = True
+    End Sub
+    ' Show effect's relays for Custom CC
+    Private Sub ShowCustomRelays()
+        Dim bytValue As Integer
+        Dim bKeep As Boolean
+
+        ' Custom relay bytes are the odd bytes from dCustomCcVal0 + 1, one per relay slot: slot 0
+        ' reads 381 and slot 6 reads 393.
+        bytValue = Data(dCustomCcVal0 + (scrCustomRelay.Value * 2) + 1)
+        bKeep = bSetData
+        bSetData = False
+        optCustomRelay1NC.Checked = (bytValue And bit4) = 0
+        optCustomRelay1Off.Checked = ((bytValue And bit4) <> 0) And ((bytValue And bit0) = 0)
+        optCustomRelay1On.Checked = ((bytValue And bit4) <> 0) And ((bytValue And bit0) <> 0)
+        optCustomRelay2NC.Checked = (bytValue And bit5) = 0
+        optCustomRelay2Off.Checked = ((bytValue And bit5) <> 0) And ((bytValue And bit1) = 0)
+        optCustomRelay2On.Checked = ((bytValue And bit5) <> 0) And ((bytValue And bit1) <> 0)
+        optCustomRelay3NC.Checked = (bytValue And bit6) = 0
+        optCustomRelay3Off.Checked = ((bytValue And bit6) <> 0) And ((bytValue And bit2) = 0)
+        optCustomRelay3On.Checked = ((bytValue And bit6) <> 0) And ((bytValue And bit2) <> 0)
+        optCustomRelay4NC.Checked = (bytValue And bit7) = 0
+        optCustomRelay4Off.Checked = ((bytValue And bit7) <> 0) And ((bytValue And bit3) = 0)
+        optCustomRelay4On.Checked = ((bytValue And bit7) <> 0) And ((bytValue And bit3) <> 0)
+        bSetData = bKeep
+    End Sub
+
+    ' Show other settings
+    Private Sub DisplayOther()
+        bSetData = False
+
+        ' TAP FSW
+        If (Data(dTapFswNum) > 0) And (Data(dTapFswNum) <= &HA) Then lstTapFsw.SelectedIndex = Data(dTapFswNum) - 1
+        ' The tap count equals the list index, where 0 is "(Off)". Values above 9 leave the
+        ' selection unchanged.
+        If (Data(dTapFxCount) <= 9) Then lstTapCount.SelectedIndex = Data(dTapFxCount)
+
+        ' Backtracking
+        ' Fx off after PC
+        chkFxShiftOffAfterPC.Checked = (Data(dFlags11) And bit0) <> 0
+        ' Wait after PC
+        spnWaitAfterPC.Value = Data(dWaitAfterPC)
+        'Enable backtracking
+        chkBacktrackOn.Checked = (Data(dFlags11) And bit4) <> 0
+        'Backtrack effects on Fx change
+        chkBacktrackFx.Checked = (Data(dFlags11) And bit5) <> 0
+        'Backtrack bank on Fx change
+        chkBacktrackBank.Checked = (Data(dFlags11) And bit6) <> 0
+
+        ' AxeFx model
+        Select Case (Data(dFlagsAxeFX) And Convert.ToByte("00001111", 2))
+            Case 3
+                lstAxeFxModel.SelectedIndex = 0
+            Case 6
+                lstAxeFxModel.SelectedIndex = 1
+            Case 7
+                lstAxeFxModel.SelectedIndex = 2
+        End Select
+
+        ' Tuner On
+        chkAxeFxTuner.Checked = (Data(dFlagsAxeFX) And bit7) <> 0
+        ' Tempo On
+        chkAxeFxTempo.Checked = (Data(dFlagsAxeFX) And bit6) <> 0
+
+        bSetData = True
+
+    End Sub
+
+    ' Displaying if CC# 32 is not allowed
+    Private Function NoCC32(CheckVal As Integer, LastVal As Integer) As Integer
+        Dim bytValue As Integer
+        If CheckVal = (bit5) Then
+            If LastVal < bit5 Then
+                bytValue = 33
+            Else
+                bytValue = 31
+            End If
+        Else
+            bytValue = CheckVal
+        End If
+        Return bytValue
+    End Function
+
+    ' Setting data based on setting and bit value
+    Private Sub SetData(intAddress As Integer, bytValue As Byte)
+        ' Writes happen only while bSetData is True, so events raised while a Display routine
+        ' loads controls change neither Data nor the dirty flag.
+        If bSetData Then
+            Data(intAddress) = bytValue
+            bSettingsDirty = True
+        End If
+    End Sub
+    ' Setting data bit based on setting
+    Public Sub SetDataBit(bytBitVal As Byte, bValue As Boolean, intDataAddress As Integer)
+        If bSetData Then
+            If bValue Then
+                Data(intDataAddress) = Data(intDataAddress) Or bytBitVal
+            Else
+                Data(intDataAddress) = Data(intDataAddress) And (bytBitVal Xor dBankRelay0)
+            End If
+            bSettingsDirty = True
+        End If
+
+    End Sub
+
+    ' Base Channel MSG
+    Private Sub chkMidiMSB_CheckedChanged(sender As Object, e As EventArgs) Handles chkMidiMSB.CheckedChanged
+        spnMidiMSB.Enabled = sender.Checked
+        SetData(3, IIf(sender.Checked, spnMidiMSB.Value, dBankRelay0))
+    End Sub
+    Private Sub chkMidiLSB_CheckedChanged(sender As Object, e As EventArgs) Handles chkMidiLSB.CheckedChanged
+        spnMidiLSB.Enabled = sender.Checked
+        SetData(4, IIf(sender.Checked, spnMidiLSB.Value, dBankRelay0))
+    End Sub
+    Private Sub spnMidiChan_ValueChanged(sender As Object, e As EventArgs) Handles spnMidiChan.ValueChanged
+        ' The spinner shows the channel as 1 to 16, but it is stored 0-based.
+        SetData(2, sender.Value - 1)
+    End Sub
+    Private Sub spnMidiMSB_ValueChanged(sender As Object, e As EventArgs) Handles spnMidiMSB.ValueChanged
+        SetData(3, sender.Value)
+    End Sub
+    Private Sub spnMidiLSB_ValueChanged(sender As Object, e As EventArgs) Handles spnMidiLSB.ValueChanged
+        SetData(4, sender.Value)
+    End Sub
+
+    ' Patch
+    Private Sub scrPatch_ValueChanged(sender As Object, e As EventArgs) Handles scrPatch.ValueChanged
+        Dim strBank As String
+        Dim strMid As String
+        ' There are 25 patches per letter, then groups of 5 and the position within the group. For
+        ' example, value 37 gives "Patch B3-3" and value 124 gives "Patch E5-5".
+        strBank = Chr(65 + scrPatch.Value \ 25)
+        strMid = (1 + (scrPatch.Value \ 5) Mod 5).ToString
+        labPatch.Text = "Patch " & strBank & strMid & "-" & (1 + (scrPatch.Value Mod 5)).ToString
+        labPatch.Refresh()
+        DisplayPatch()
+    End Sub
+
+
+End Class
