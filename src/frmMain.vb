@@ -26,6 +26,10 @@ Partial Public Class frmMain
     ''' element and no more.
     ''' </summary>
     Const bit7 As Integer = 128
+    ' Masks of several bits: the low nibble, the high nibble and the seven bits of a MIDI value.
+    Const bit0to3 As Integer = &HF
+    Const bit4to7 As Integer = &HF0
+    Const bit0to6 As Integer = &H7F
 
     ''' <summary>
     ''' The four values run 0 to 3 in the order listed, so any code comparing them by size depends
@@ -132,6 +136,17 @@ Partial Public Class frmMain
     ''' instead of wrapping.
     ''' </summary>
     Dim Data() As Byte
+    ' Sizes of the 15 library messages, and their bytes packed in order.
+    Dim MsgSize(14) As Byte
+    Dim MsgData(254) As Byte
+    ' Set by every write to the settings, cleared when they are loaded or saved.
+    Dim bSettingsDirty As Boolean
+
+    Public Sub New()
+        InitializeComponent()
+        ' Up to dBankMidi0 + 24, the last address that SaveFile writes.
+        ReDim Data(dBankMidi0 + 24)
+    End Sub
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
