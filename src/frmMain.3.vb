@@ -215,7 +215,35 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub File_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        If SaveIfDirty() Then Me.Close()
+        ' FormClosing asks to save unsaved changes.
+        Me.Close()
+    End Sub
+
+    Private Sub MenuFileNew()
+        If SaveIfDirty() Then
+            LoadDefaults()
+            ShowSettings()
+            bSetData = True
+            strFileNow = ""
+            Me.Text = My.Application.Info.ProductName
+            bSettingsDirty = False
+        End If
+    End Sub
+
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
+        MenuFileNew()
+    End Sub
+
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+        MenuFileOpen()
+    End Sub
+
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
+        MenuFileSave()
+    End Sub
+
+    Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
+        MenuFileSaveAs()
     End Sub
 
     Private Sub MenuFileSaveAs()
@@ -484,7 +512,8 @@ Partial Public Class frmMain
         ' A failure to start the browser is swallowed, and Finally restores the cursor either way.
         Try
             Me.Cursor = Cursors.AppStarting
-            System.Diagnostics.Process.Start("http://tb12-wiki.example/wiki/doku.php?id=dravovio_tb-12_v1" &
+            ' Mono cannot open a URL by itself, so the desktop's URL opener is started.
+            System.Diagnostics.Process.Start("xdg-open", "http://tb12-wiki.example/wiki/doku.php?id=dravovio_tb-12_v1" &
                                              strPage)
 
         Catch ex As Exception
@@ -496,6 +525,26 @@ Partial Public Class frmMain
     End Sub
 
 #End Region
+
+    ' The shortcuts that the menu shows, from anywhere in the window (KeyPreview is on).
+    Private Sub frmMain_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        Select Case e.KeyData
+            Case Keys.Control Or Keys.N
+                MenuFileNew()
+            Case Keys.Control Or Keys.O
+                MenuFileOpen()
+            Case Keys.Control Or Keys.S
+                MenuFileSave()
+            Case Keys.Control Or Keys.A
+                MenuFileSaveAs()
+            Case Keys.F1
+                MenuHelpGuide()
+            Case Else
+                Return
+        End Select
+        ' Not passed on to the control in focus.
+        e.SuppressKeyPress = True
+    End Sub
 
     Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Only user-initiated closes prompt. Closes for other reasons, such as Windows shutdown,

@@ -23,13 +23,17 @@ Friend Module Ui
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms
-                    If TypeOf f Is EvveRex.frmMain OrElse Not f.Visible OrElse seen.Contains(f) OrElse queue.Count = 0 Then Continue For
+                    If TypeOf f Is EvveRex.frmMain OrElse Not f.Visible OrElse seen.Contains(f) Then Continue For
                     seen.Add(f)
                     Answered.Add(f.Text)
+                    If queue.Count = 0 Then
+                        ' A dialog nobody expected: recorded and dismissed.
+                        f.DialogResult = DialogResult.Cancel
+                        Exit For
+                    End If
                     Dim reply = queue.Dequeue()
-                    Dim box = Find(Of ComboBox)(f, Function(c) True)
                     If reply.Contains("/") Then
-                        box.Text = reply
+                        Find(Of ComboBox)(f, Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = reply
                         CType(f.AcceptButton, Button).PerformClick()
                     Else
                         Find(Of Button)(f, Function(b) b.Text.Replace("&", "") = reply).PerformClick()
@@ -46,6 +50,49 @@ Friend Module Ui
         End Try
         Assert.Empty(queue)
     End Sub
+
+    ' A key pressed on a control, as Windows Forms hands it to the control's (and, with
+    ' KeyPreview, the form's) KeyDown handlers.
+    Function Press(c As Control, key As Keys) As KeyEventArgs
+        Dim e As New KeyEventArgs(key)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {e})
+        Return e
+    End Function
+
+    ' A new empty folder for the test's files.
+    Function TempDir() As String
+        Dim d = Path.Combine(Path.GetTempPath(), "evverex-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(d)
+        Return d
+    End Function
+
+    ' One data record of an .eep file: byte count, address, type 00, the bytes, the checksum.
+    Function Record(address As Integer, ParamArray bytes() As Byte) As String
+        Dim all As New List(Of Byte) From {CByte(bytes.Length), CByte(address \ 256), CByte(address And 255), 0}
+        all.AddRange(bytes)
+        Dim sum = 0
+        For Each b In all
+            sum += b
+        Next
+        all.Add(CByte((256 - sum Mod 256) And 255))
+        Return ":" & String.Concat(all.Select(Function(b) b.ToString("X2")))
+    End Function
+
+    ' The bytes that an .eep file sets, by address, in record order; every checksum must add up.
+    Function ReadEep(file As String) As List(Of KeyValuePair(Of Integer, Byte))
+        Dim result As New List(Of KeyValuePair(Of Integer, Byte))
+        Dim lines = IO.File.ReadAllLines(file)
+        Assert.Equal(":00000001FF", lines.Last())
+        For Each line In lines.Take(lines.Length - 1)
+            Dim b = Enumerable.Range(0, (line.Length - 1) \ 2).Select(Function(i) Convert.ToByte(line.Substring(1 + 2 * i, 2), 16)).ToArray()
+            Assert.Equal(0, b.Sum(Function(x) CInt(x)) Mod 256)
+            Assert.Equal(0, CInt(b(3)))
+            For i = 0 To b(0) - 1
+                result.Add(New KeyValuePair(Of Integer, Byte)(b(1) * 256 + b(2) + i, b(4 + i)))
+            Next
+        Next
+        Return result
+    End Function
 
     Function Find(Of T As Control)(parent As Control, test As Func(Of T, Boolean)) As T
         For Each c As Control In parent.Controls
