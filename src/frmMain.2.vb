@@ -758,5 +758,55 @@ Partial Public Class frmMain
         DisplayPatch()
     End Sub
 
+    Private Sub spnMidiPC_ValueChanged(sender As Object, e As EventArgs) Handles spnMidiPC.ValueChanged
+        ' Bits 0-6 are the program number; bit7 is the F9 state and stays as it is.
+        SetData(dPatchNum0 + scrPatch.Value, (Data(dPatchNum0 + scrPatch.Value) And bit7) Or CInt(sender.Value))
+    End Sub
+    Private Sub chkPatchFx_CheckedChanged(sender As Object, e As EventArgs) Handles chkPatchF1.CheckedChanged, chkPatchF2.CheckedChanged,
+            chkPatchF3.CheckedChanged, chkPatchF4.CheckedChanged, chkPatchF5.CheckedChanged, chkPatchF6.CheckedChanged,
+            chkPatchF7.CheckedChanged, chkPatchF8.CheckedChanged
+        ' F1 to F8 are bit0 to bit7 of the patch's effects byte.
+        SetDataBit(2 ^ Array.IndexOf({chkPatchF1, chkPatchF2, chkPatchF3, chkPatchF4, chkPatchF5, chkPatchF6, chkPatchF7, chkPatchF8}, sender),
+                   sender.Checked, dPatchFx1 + scrPatch.Value)
+    End Sub
+    Private Sub chkPatchF9_CheckedChanged(sender As Object, e As EventArgs) Handles chkPatchF9.CheckedChanged
+        SetDataBit(bit7, sender.Checked, dPatchNum0 + scrPatch.Value)
+    End Sub
+
+    ' Bank
+    Private Sub scrBank_ValueChanged(sender As Object, e As EventArgs) Handles scrBank.ValueChanged
+        ' Five banks per letter, for example value 6 gives "Bank B2".
+        labBank.Text = "Bank " & Chr(65 + scrBank.Value \ 5) & (1 + scrBank.Value Mod 5).ToString
+        labBank.Refresh()
+        DisplayBank()
+    End Sub
+    Private Sub optBankRelay_CheckedChanged(sender As Object, e As EventArgs) Handles optBankRelay1NC.CheckedChanged, optBankRelay1Off.CheckedChanged,
+            optBankRelay1On.CheckedChanged, optBankRelay2NC.CheckedChanged, optBankRelay2Off.CheckedChanged, optBankRelay2On.CheckedChanged,
+            optBankRelay3NC.CheckedChanged, optBankRelay3Off.CheckedChanged, optBankRelay3On.CheckedChanged,
+            optBankRelay4NC.CheckedChanged, optBankRelay4Off.CheckedChanged, optBankRelay4On.CheckedChanged
+        Dim intIndex As Integer
+        ' Only the option that becomes checked writes.
+        If sender.Checked Then
+            intIndex = Array.IndexOf({optBankRelay1NC, optBankRelay1Off, optBankRelay1On, optBankRelay2NC, optBankRelay2Off, optBankRelay2On,
+                                      optBankRelay3NC, optBankRelay3Off, optBankRelay3On, optBankRelay4NC, optBankRelay4Off, optBankRelay4On}, sender)
+            SetRelay(dBankRelay0 + scrBank.Value, intIndex \ 3 + 1, intIndex Mod 3)
+        End If
+    End Sub
+    ' Sets relay 1 to 4 of a relay byte to No Change (0), Off (1) or On (2), by the rule in
+    ' DisplayBank's comment. The other relays' bits stay.
+    Private Sub SetRelay(intAddress As Integer, intRelay As Integer, intState As Integer)
+        SetDataBit(2 ^ (intRelay + 3), intState <> 0, intAddress)
+        SetDataBit(2 ^ (intRelay - 1), intState = 2, intAddress)
+    End Sub
+    Private Sub chkBankLib1_CheckedChanged(sender As Object, e As EventArgs) Handles chkBankLib1.CheckedChanged, spnBankLib1.ValueChanged
+        ' The low nibble is the 1st library message, 0 while unchecked.
+        spnBankLib1.Enabled = chkBankLib1.Checked
+        SetData(dBankMidi0 + scrBank.Value, (Data(dBankMidi0 + scrBank.Value) And bit4to7) Or IIf(chkBankLib1.Checked, CInt(spnBankLib1.Value), 0))
+    End Sub
+    Private Sub chkBankLib2_CheckedChanged(sender As Object, e As EventArgs) Handles chkBankLib2.CheckedChanged, SpnBankLib2.ValueChanged
+        ' The high nibble is the 2nd library message, 0 while unchecked.
+        SpnBankLib2.Enabled = chkBankLib2.Checked
+        SetData(dBankMidi0 + scrBank.Value, (Data(dBankMidi0 + scrBank.Value) And bit0to3) Or IIf(chkBankLib2.Checked, CInt(SpnBankLib2.Value) << 4, 0))
+    End Sub
 
 End Class

@@ -143,9 +143,10 @@ Partial Public Class frmMain
     Dim bSettingsDirty As Boolean
 
     Public Sub New()
-        InitializeComponent()
-        ' Up to dBankMidi0 + 24, the last address that SaveFile writes.
+        ' Up to dBankMidi0 + 24, the last address that SaveFile writes; dimensioned first, as the
+        ' control events that InitializeComponent raises already read it.
         ReDim Data(dBankMidi0 + 24)
+        InitializeComponent()
     End Sub
 
     'Required by the Windows Form Designer

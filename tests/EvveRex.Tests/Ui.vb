@@ -94,6 +94,20 @@ Friend Module Ui
         Return result
     End Function
 
+    ' What Save As writes now, by address.
+    Function Saved(f As EvveRex.frmMain) As Dictionary(Of Integer, Byte)
+        Dim file = Path.Combine(TempDir(), "saved.eep")
+        Answer(Sub() f.SaveAsToolStripMenuItem.PerformClick(), file)
+        Return ReadEep(file).ToDictionary(Function(p) p.Key, Function(p) p.Value)
+    End Function
+
+    ' Save As, then Open of the same file; returns what was saved, by address.
+    Function SaveAndOpen(f As EvveRex.frmMain) As Dictionary(Of Integer, Byte)
+        Dim bytes = Saved(f)
+        Answer(Sub() f.OpenToolStripMenuItem.PerformClick(), f.SaveFileDialog1.FileName)
+        Return bytes
+    End Function
+
     Function Find(Of T As Control)(parent As Control, test As Func(Of T, Boolean)) As T
         For Each c As Control In parent.Controls
             If TypeOf c Is T AndAlso test(CType(c, T)) Then Return CType(c, T)
