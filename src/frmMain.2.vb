@@ -809,4 +809,142 @@ Partial Public Class frmMain
         SetData(dBankMidi0 + scrBank.Value, (Data(dBankMidi0 + scrBank.Value) And bit0to3) Or IIf(chkBankLib2.Checked, CInt(SpnBankLib2.Value) << 4, 0))
     End Sub
 
+    ' Effect
+    Private Sub scrEffect_ValueChanged(sender As Object, e As EventArgs) Handles scrEffect.ValueChanged
+        Select Case scrEffect.Value
+            Case 0 To 8
+                labEffect.Text = "Effect F" & (scrEffect.Value + 1).ToString
+            Case 9
+                labEffect.Text = "Tap FX"
+            Case 10
+                labEffect.Text = "FX-Shift"
+            Case Else
+                labEffect.Text = "User Slot " & scrEffect.Value.ToString
+        End Select
+        labEffect.Refresh()
+        grpMeGroups.Visible = (lstMfcVersion.SelectedIndex <> 1) And (scrEffect.Value <= 8 Or scrEffect.Value = 10)
+        ' Only F1 to F9 have mode bits.
+        chkEffectMomentary.Enabled = scrEffect.Value <= 8
+        chkEffectSendAfterPC.Enabled = scrEffect.Value <= 8
+        chkEffectPersistent.Enabled = scrEffect.Value <= 8
+        DisplayEffect()
+    End Sub
+    ' Address of byte +intOffset of the effect's six bytes
+    Private Function EffectAddress(intOffset As Integer) As Integer
+        Return dCcFx0 + (scrEffect.Value * 6) + intOffset
+    End Function
+    ' Effect CC A number (+0): the CC number, bit7 + 1 for library messages, 255 for neither
+    Private Sub chkEffectCCaNum_CheckedChanged(sender As Object, e As EventArgs) Handles chkEffectCCaNum.CheckedChanged, chkEffectLibrary.CheckedChanged,
+            spnEffectCCaNum.ValueChanged
+        ' CC number and library exclude each other.
+        If sender Is chkEffectCCaNum And chkEffectCCaNum.Checked Then chkEffectLibrary.Checked = False
+        If sender Is chkEffectLibrary And chkEffectLibrary.Checked Then chkEffectCCaNum.Checked = False
+        spnEffectCCaNum.Enabled = chkEffectCCaNum.Checked
+        chkEffectCCaOff.Enabled = chkEffectCCaNum.Checked Or chkEffectLibrary.Checked
+        chkEffectCCaOn.Enabled = chkEffectCCaOff.Enabled
+        ' Library numbers are shown in place of the CC values.
+        spnEffectLibOff.Visible = chkEffectLibrary.Checked
+        spnEffectLibOn.Visible = chkEffectLibrary.Checked
+        spnEffectCCaOff.Visible = Not chkEffectLibrary.Checked
+        spnEffectCCaOn.Visible = Not chkEffectLibrary.Checked
+        If chkEffectCCaNum.Checked Then
+            If bSetData Then spnEffectCCaNum.Value = NoCC32(spnEffectCCaNum.Value, Data(EffectAddress(0)))
+            SetData(EffectAddress(0), spnEffectCCaNum.Value)
+        ElseIf chkEffectLibrary.Checked Then
+            SetData(EffectAddress(0), bit7 + 1)
+        Else
+            SetData(EffectAddress(0), 255)
+        End If
+        chkEffectCCaOff_CheckedChanged(sender, e)
+    End Sub
+    ' Effect CC A off (+1) and on (+2) values: 255 while unchecked, or library numbers, 0 while unchecked
+    Private Sub chkEffectCCaOff_CheckedChanged(sender As Object, e As EventArgs) Handles chkEffectCCaOff.CheckedChanged, chkEffectCCaOn.CheckedChanged,
+            spnEffectCCaOff.ValueChanged, spnEffectCCaOn.ValueChanged, spnEffectLibOff.ValueChanged, spnEffectLibOn.ValueChanged
+        spnEffectCCaOff.Enabled = chkEffectCCaOff.Checked And chkEffectCCaOff.Enabled
+        spnEffectLibOff.Enabled = spnEffectCCaOff.Enabled
+        spnEffectCCaOn.Enabled = chkEffectCCaOn.Checked And chkEffectCCaOn.Enabled
+        spnEffectLibOn.Enabled = spnEffectCCaOn.Enabled
+        If chkEffectLibrary.Checked Then
+            SetData(EffectAddress(1), IIf(chkEffectCCaOff.Checked, spnEffectLibOff.Value, 0))
+            SetData(EffectAddress(2), IIf(chkEffectCCaOn.Checked, spnEffectLibOn.Value, 0))
+        ElseIf chkEffectCCaNum.Checked Then
+            SetData(EffectAddress(1), IIf(chkEffectCCaOff.Checked, spnEffectCCaOff.Value, 255))
+            SetData(EffectAddress(2), IIf(chkEffectCCaOn.Checked, spnEffectCCaOn.Value, 255))
+        End If
+    End Sub
+    ' Effect CC B number (+3): the CC number, bit7 for relays, 255 for neither
+    Private Sub chkEffectCCbNum_CheckedChanged(sender As Object, e As EventArgs) Handles chkEffectCCbNum.CheckedChanged, chkEffectCCbRelays.CheckedChanged,
+            spnEffectCCbNum.ValueChanged
+        ' CC number and relays exclude each other.
+        If sender Is chkEffectCCbNum And chkEffectCCbNum.Checked Then chkEffectCCbRelays.Checked = False
+        If sender Is chkEffectCCbRelays And chkEffectCCbRelays.Checked Then chkEffectCCbNum.Checked = False
+        spnEffectCCbNum.Enabled = chkEffectCCbNum.Checked
+        chkEffectCCbOff.Enabled = chkEffectCCbNum.Checked
+        chkEffectCCbOn.Enabled = chkEffectCCbNum.Checked
+        grpEffectRelays.Visible = chkEffectCCbRelays.Checked
+        If chkEffectCCbNum.Checked Then
+            If bSetData Then spnEffectCCbNum.Value = NoCC32(spnEffectCCbNum.Value, Data(EffectAddress(3)))
+            SetData(EffectAddress(3), spnEffectCCbNum.Value)
+        ElseIf chkEffectCCbRelays.Checked Then
+            If sender Is chkEffectCCbRelays Then
+                ' Bytes +4 and +5 become the relays for effect OFF and ON, all No Change to start.
+                SetData(EffectAddress(3), bit7)
+                SetData(EffectAddress(4), 0)
+                SetData(EffectAddress(5), 0)
+                ShowEffectRelays()
+            End If
+        Else
+            SetData(EffectAddress(3), 255)
+        End If
+        chkEffectCCbOff_CheckedChanged(sender, e)
+    End Sub
+    ' Effect CC B off (+4) and on (+5) values, 255 while unchecked
+    Private Sub chkEffectCCbOff_CheckedChanged(sender As Object, e As EventArgs) Handles chkEffectCCbOff.CheckedChanged, chkEffectCCbOn.CheckedChanged,
+            spnEffectCCbOff.ValueChanged, spnEffectCCbOn.ValueChanged
+        spnEffectCCbOff.Enabled = chkEffectCCbOff.Checked And chkEffectCCbOff.Enabled
+        spnEffectCCbOn.Enabled = chkEffectCCbOn.Checked And chkEffectCCbOn.Enabled
+        If chkEffectCCbNum.Checked Then
+            SetData(EffectAddress(4), IIf(chkEffectCCbOff.Checked, spnEffectCCbOff.Value, 255))
+            SetData(EffectAddress(5), IIf(chkEffectCCbOn.Checked, spnEffectCCbOn.Value, 255))
+        End If
+    End Sub
+    Private Sub chkEffectOffRelays_CheckedChanged(sender As Object, e As EventArgs) Handles chkEffectOffRelays.CheckedChanged
+        ShowEffectRelays()
+    End Sub
+    Private Sub optEffectRelay_CheckedChanged(sender As Object, e As EventArgs) Handles optEffectRelay1NC.CheckedChanged, optEffectRelay1Off.CheckedChanged,
+            optEffectRelay1On.CheckedChanged, optEffectRelay2NC.CheckedChanged, optEffectRelay2Off.CheckedChanged, optEffectRelay2On.CheckedChanged,
+            optEffectRelay3NC.CheckedChanged, optEffectRelay3Off.CheckedChanged, optEffectRelay3On.CheckedChanged,
+            optEffectRelay4NC.CheckedChanged, optEffectRelay4Off.CheckedChanged, optEffectRelay4On.CheckedChanged
+        Dim intIndex As Integer
+        If sender.Checked Then
+            intIndex = Array.IndexOf({optEffectRelay1NC, optEffectRelay1Off, optEffectRelay1On, optEffectRelay2NC, optEffectRelay2Off, optEffectRelay2On,
+                                      optEffectRelay3NC, optEffectRelay3Off, optEffectRelay3On, optEffectRelay4NC, optEffectRelay4Off, optEffectRelay4On}, sender)
+            SetRelay(EffectAddress(IIf(chkEffectOffRelays.Checked, 4, 5)), intIndex \ 3 + 1, intIndex Mod 3)
+        End If
+    End Sub
+    ' Effect modes, as DisplayEffect reads them
+    Private Sub chkEffectMode_CheckedChanged(sender As Object, e As EventArgs) Handles chkEffectMomentary.CheckedChanged, chkEffectSendAfterPC.CheckedChanged,
+            chkEffectPersistent.CheckedChanged
+        Dim intMode As Integer
+        intMode = Array.IndexOf({chkEffectMomentary, chkEffectSendAfterPC, chkEffectPersistent}, sender)
+        Select Case scrEffect.Value
+            Case 0 To 7
+                SetDataBit(2 ^ scrEffect.Value, sender.Checked, {dFxMomentary, dFxAfterPC, dFxPersist}(intMode))
+            Case 8
+                SetDataBit({bit2, bit1, bit3}(intMode), sender.Checked, dFlags11)
+        End Select
+    End Sub
+    ' Effect groups, as DisplayEffect reads them: effect 8 is the low nibble of 367, effect 10 its high one
+    Private Sub chkMeGroup_CheckedChanged(sender As Object, e As EventArgs) Handles chkMeGroup1.CheckedChanged, chkMeGroup2.CheckedChanged,
+            chkMeGroup3.CheckedChanged, chkMeGroup4.CheckedChanged
+        Dim intBit As Integer
+        intBit = Array.IndexOf({chkMeGroup1, chkMeGroup2, chkMeGroup3, chkMeGroup4}, sender)
+        Select Case scrEffect.Value
+            Case 0 To 8
+                SetDataBit(2 ^ (intBit + 4 * (scrEffect.Value Mod 2)), sender.Checked, dMeGroupFx12 + (scrEffect.Value \ 2))
+            Case 10
+                SetDataBit(2 ^ (intBit + 4), sender.Checked, 367)
+        End Select
+    End Sub
+
 End Class

@@ -13,33 +13,41 @@ Friend Module Ui
         Return f
     End Function
 
-    ' Runs the action and answers each dialog it opens, in order: a button's text, or a
-    ' file's path for a file dialog. The captions of the answered dialogs go to Answered.
-    Sub Answer(action As Action, ParamArray answers() As String)
-        Dim queue As New Queue(Of String)(answers)
-        Dim seen As New HashSet(Of Form)
+    ' Runs the action and answers each dialog it opens, in order: a button's text, a file's path
+    ' for a file dialog, or what to do on the dialog (an Action(Of Form)). The captions of the
+    ' dialogs answered go to Answered; a dialog with no answer left is dismissed.
+    Sub Answer(action As Action, ParamArray answers() As Object)
+        Dim queue As New Queue(Of Object)(answers)
+        Dim last As Form = Nothing
+        Dim waited = Stopwatch.StartNew()
         Dim timer As New Timer With {.Interval = 100}
         Answered.Clear()
         AddHandler timer.Tick,
             Sub()
-                For Each f As Form In Application.OpenForms
-                    If TypeOf f Is EvveRex.frmMain OrElse Not f.Visible OrElse seen.Contains(f) Then Continue For
-                    seen.Add(f)
-                    Answered.Add(f.Text)
-                    If queue.Count = 0 Then
-                        ' A dialog nobody expected: recorded and dismissed.
-                        f.DialogResult = DialogResult.Cancel
-                        Exit For
-                    End If
-                    Dim reply = queue.Dequeue()
-                    If reply.Contains("/") Then
-                        Find(Of ComboBox)(f, Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = reply
-                        CType(f.AcceptButton, Button).PerformClick()
-                    Else
-                        Find(Of Button)(f, Function(b) b.Text.Replace("&", "") = reply).PerformClick()
-                    End If
-                    Exit For
-                Next
+                Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(o) o.Visible AndAlso Not TypeOf o Is EvveRex.frmMain)
+                If f Is Nothing Then Return
+                If f Is last Then
+                    ' A dialog left open by a failed answer is closed after a while, so no test hangs.
+                    If waited.Elapsed.TotalSeconds > 20 Then f.DialogResult = DialogResult.Cancel
+                    Return
+                End If
+                waited.Restart()
+                Answered.Add(f.Text)
+                last = f
+                If queue.Count = 0 Then
+                    f.DialogResult = DialogResult.Cancel
+                    Return
+                End If
+                Dim reply = queue.Dequeue()
+                If TypeOf reply Is Action(Of Form) Then
+                    ' Done after this tick, so a message box that it opens is answered by the next.
+                    f.BeginInvoke(reply, f)
+                ElseIf CStr(reply).Contains("/") Then
+                    Find(Of ComboBox)(f, Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = CStr(reply)
+                    CType(f.AcceptButton, Button).PerformClick()
+                Else
+                    Find(Of Button)(f, Function(b) b.Text.Replace("&", "") = CStr(reply)).PerformClick()
+                End If
             End Sub
         timer.Start()
         Try
