@@ -947,4 +947,146 @@ Partial Public Class frmMain
         End Select
     End Sub
 
+    ' Pedal
+    Private Sub optPedal1_CheckedChanged(sender As Object, e As EventArgs) Handles optPedal1.CheckedChanged
+        DisplayPedals()
+    End Sub
+    ' Address of the pedal's byte of a pair
+    Private Function PedalAddress(intAddress As Integer) As Integer
+        Return intAddress + IIf(optPedal1.Checked, 0, 1)
+    End Function
+    Private Sub chkPedalCcNum_CheckedChanged(sender As Object, e As EventArgs) Handles chkPedalCcNum.CheckedChanged, spnPedalCcNum.ValueChanged
+        spnPedalCcNum.Enabled = chkPedalCcNum.Checked
+        If chkPedalCcNum.Checked Then
+            If bSetData Then spnPedalCcNum.Value = NoCC32(spnPedalCcNum.Value, Data(PedalAddress(dPedalCcNum)))
+            SetData(PedalAddress(dPedalCcNum), spnPedalCcNum.Value)
+        Else
+            SetData(PedalAddress(dPedalCcNum), 255)
+        End If
+    End Sub
+    Private Sub chkPedalSendCcAfterPC_CheckedChanged(sender As Object, e As EventArgs) Handles chkPedalSendCcAfterPC.CheckedChanged,
+            optPedalSendCcAfterPC.CheckedChanged, spnPedalSendCcAfterPC.ValueChanged
+        ' 255 while off, &HFE to send the last value, else the value
+        optPedalSendCcAfterPC.Enabled = chkPedalSendCcAfterPC.Checked
+        spnPedalSendCcAfterPC.Enabled = chkPedalSendCcAfterPC.Checked And Not optPedalSendCcAfterPC.Checked
+        If Not chkPedalSendCcAfterPC.Checked Then
+            SetData(PedalAddress(dPedalAfterPC), 255)
+        ElseIf optPedalSendCcAfterPC.Checked Then
+            SetData(PedalAddress(dPedalAfterPC), &HFE)
+        Else
+            SetData(PedalAddress(dPedalAfterPC), spnPedalSendCcAfterPC.Value)
+        End If
+    End Sub
+    Private Sub spnPedalDeadToe_ValueChanged(sender As Object, e As EventArgs) Handles spnPedalDeadToe.ValueChanged
+        SetData(PedalAddress(dPedalToeDead), sender.Value)
+    End Sub
+    Private Sub spnPedalDeadHeel_ValueChanged(sender As Object, e As EventArgs) Handles spnPedalDeadHeel.ValueChanged
+        SetData(PedalAddress(dPedalHeelDead), sender.Value)
+    End Sub
+    Private Sub chkPedalCcDisable_CheckedChanged(sender As Object, e As EventArgs) Handles chkPedalCcDisable.CheckedChanged, spnPedalCcDisable.ValueChanged
+        spnPedalCcDisable.Enabled = chkPedalCcDisable.Checked
+        SetData(PedalAddress(dPedalPanicVal), IIf(chkPedalCcDisable.Checked, spnPedalCcDisable.Value, 255))
+    End Sub
+    Private Sub chkPedalFullRange_CheckedChanged(sender As Object, e As EventArgs) Handles chkPedalFullRange.CheckedChanged
+        If bSetData Then
+            PedalFullRange(IIf(optPedal1.Checked, 0, 1)) = sender.Checked
+            bSettingsDirty = True
+        End If
+    End Sub
+
+    ' Custom
+    Private Sub optCustomMsgB_CheckedChanged(sender As Object, e As EventArgs) Handles optCustomMsgB.CheckedChanged
+        ' Library messages for the 1st message only (on v2.2), relays for the 2nd only
+        chkCustomLibrary.Visible = optCustomMsgA.Checked And (lstMfcVersion.SelectedIndex = 3)
+        chkCustomRelays.Visible = optCustomMsgB.Checked
+        DisplayCustom()
+    End Sub
+    ' Custom CC number: the CC number, bit7 + 1 for library messages (1st), bit7 for relays (2nd), 255 for none
+    Private Sub chkCustomCcNum_CheckedChanged(sender As Object, e As EventArgs) Handles chkCustomCcNum.CheckedChanged, chkCustomLibrary.CheckedChanged,
+            chkCustomRelays.CheckedChanged, spnCustomCcNum.ValueChanged
+        Dim intMsg As Integer
+        Dim intLoop As Integer
+        Dim bLibrary As Boolean
+        Dim bRelays As Boolean
+
+        intMsg = IIf(optCustomMsgA.Checked, 0, 1)
+        ' The CC number excludes library messages and relays.
+        If sender Is chkCustomCcNum And chkCustomCcNum.Checked Then
+            chkCustomLibrary.Checked = False
+            chkCustomRelays.Checked = False
+        End If
+        If (sender Is chkCustomLibrary Or sender Is chkCustomRelays) AndAlso sender.Checked Then chkCustomCcNum.Checked = False
+        bLibrary = chkCustomLibrary.Checked And intMsg = 0
+        bRelays = chkCustomRelays.Checked And intMsg = 1
+        spnCustomCcNum.Enabled = chkCustomCcNum.Checked
+        grpCustomRelays.Visible = bRelays
+        If chkCustomCcNum.Checked Then
+            If bSetData Then spnCustomCcNum.Value = NoCC32(spnCustomCcNum.Value, Data(dCustomCcNum + intMsg))
+            SetData(dCustomCcNum + intMsg, spnCustomCcNum.Value)
+        ElseIf bLibrary Then
+            SetData(dCustomCcNum, bit7 + 1)
+        ElseIf bRelays Then
+            If sender Is chkCustomRelays Then
+                ' The odd bytes 381 to 393 become relays, all No Change to start.
+                SetData(379, bit7)
+                For intLoop = 0 To 6
+                    SetData(dCustomCcVal0 + (intLoop * 2) + 1, 0)
+                Next
+                ShowCustomRelays()
+            End If
+        Else
+            SetData(dCustomCcNum + intMsg, 255)
+        End If
+        chkCustomOff_CheckedChanged(sender, e)
+    End Sub
+    ' Custom values for no footswitch and footswitches 1 to 6: 255 while unchecked, or library
+    ' numbers, 0 while unchecked
+    Private Sub chkCustomOff_CheckedChanged(sender As Object, e As EventArgs) Handles chkCustomOff.CheckedChanged, chkCustom1.CheckedChanged,
+            chkCustom2.CheckedChanged, chkCustom3.CheckedChanged, chkCustom4.CheckedChanged, chkCustom5.CheckedChanged, chkCustom6.CheckedChanged,
+            spnCustomOff.ValueChanged, spnCustom1.ValueChanged, spnCustom2.ValueChanged, spnCustom3.ValueChanged, spnCustom4.ValueChanged,
+            spnCustom5.ValueChanged, spnCustom6.ValueChanged, spnCustLibOff.ValueChanged, spnCustLib1.ValueChanged, spnCustLib2.ValueChanged,
+            spnCustLib3.ValueChanged, spnCustLib4.ValueChanged, spnCustLib5.ValueChanged, spnCustLib6.ValueChanged
+        Dim chkValue() As CheckBox = {chkCustomOff, chkCustom1, chkCustom2, chkCustom3, chkCustom4, chkCustom5, chkCustom6}
+        Dim spnValue() As NumericUpDown = {spnCustomOff, spnCustom1, spnCustom2, spnCustom3, spnCustom4, spnCustom5, spnCustom6}
+        Dim spnLib() As NumericUpDown = {spnCustLibOff, spnCustLib1, spnCustLib2, spnCustLib3, spnCustLib4, spnCustLib5, spnCustLib6}
+        Dim intMsg As Integer
+        Dim intLoop As Integer
+        Dim bLibrary As Boolean
+
+        intMsg = IIf(optCustomMsgA.Checked, 0, 1)
+        bLibrary = chkCustomLibrary.Checked And intMsg = 0
+        For intLoop = 0 To 6
+            chkValue(intLoop).Enabled = chkCustomCcNum.Checked Or bLibrary
+            spnValue(intLoop).Enabled = chkValue(intLoop).Checked And chkValue(intLoop).Enabled
+            spnLib(intLoop).Enabled = spnValue(intLoop).Enabled
+            ' Library numbers are shown in place of the CC values.
+            spnValue(intLoop).Visible = Not bLibrary
+            spnLib(intLoop).Visible = bLibrary
+            If bLibrary Then
+                SetData(dCustomCcVal0 + (intLoop * 2), IIf(chkValue(intLoop).Checked, spnLib(intLoop).Value, 0))
+            ElseIf chkCustomCcNum.Checked Then
+                SetData(dCustomCcVal0 + (intLoop * 2) + intMsg, IIf(chkValue(intLoop).Checked, spnValue(intLoop).Value, 255))
+            End If
+        Next
+    End Sub
+    Private Sub scrCustomRelay_ValueChanged(sender As Object, e As EventArgs) Handles scrCustomRelay.ValueChanged
+        labCustomRelay.Text = IIf(scrCustomRelay.Value = 0, "No Footswitch", "Fsw #" & scrCustomRelay.Value.ToString)
+        labCustomRelay.Refresh()
+        ShowCustomRelays()
+    End Sub
+    Private Sub optCustomRelay_CheckedChanged(sender As Object, e As EventArgs) Handles optCustomRelay1NC.CheckedChanged, optCustomRelay1Off.CheckedChanged,
+            optCustomRelay1On.CheckedChanged, optCustomRelay2NC.CheckedChanged, optCustomRelay2Off.CheckedChanged, optCustomRelay2On.CheckedChanged,
+            optCustomRelay3NC.CheckedChanged, optCustomRelay3Off.CheckedChanged, optCustomRelay3On.CheckedChanged,
+            optCustomRelay4NC.CheckedChanged, optCustomRelay4Off.CheckedChanged, optCustomRelay4On.CheckedChanged
+        Dim intIndex As Integer
+        If sender.Checked Then
+            intIndex = Array.IndexOf({optCustomRelay1NC, optCustomRelay1Off, optCustomRelay1On, optCustomRelay2NC, optCustomRelay2Off, optCustomRelay2On,
+                                      optCustomRelay3NC, optCustomRelay3Off, optCustomRelay3On, optCustomRelay4NC, optCustomRelay4Off, optCustomRelay4On}, sender)
+            SetRelay(dCustomCcVal0 + (scrCustomRelay.Value * 2) + 1, intIndex \ 3 + 1, intIndex Mod 3)
+        End If
+    End Sub
+    Private Sub chkCustomLast_CheckedChanged(sender As Object, e As EventArgs) Handles chkCustomLast.CheckedChanged
+        SetDataBit(bit7, sender.Checked, dFlags11)
+    End Sub
+
 End Class
