@@ -1089,4 +1089,51 @@ Partial Public Class frmMain
         SetDataBit(bit7, sender.Checked, dFlags11)
     End Sub
 
+    ' Other
+    Private Sub lstTapFsw_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstTapFsw.SelectedIndexChanged
+        SetData(dTapFswNum, sender.SelectedIndex + 1)
+    End Sub
+    Private Sub lstTapCount_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstTapCount.SelectedIndexChanged
+        SetData(dTapFxCount, sender.SelectedIndex)
+    End Sub
+    Private Sub chkFxShiftOffAfterPC_CheckedChanged(sender As Object, e As EventArgs) Handles chkFxShiftOffAfterPC.CheckedChanged
+        SetDataBit(bit0, sender.Checked, dFlags11)
+    End Sub
+    Private Sub spnWaitAfterPC_ValueChanged(sender As Object, e As EventArgs) Handles spnWaitAfterPC.ValueChanged
+        SetData(dWaitAfterPC, sender.Value)
+    End Sub
+    Private Sub chkBacktrackOn_CheckedChanged(sender As Object, e As EventArgs) Handles chkBacktrackOn.CheckedChanged
+        SetDataBit(bit4, sender.Checked, dFlags11)
+    End Sub
+    Private Sub chkBacktrackFx_CheckedChanged(sender As Object, e As EventArgs) Handles chkBacktrackFx.CheckedChanged
+        SetDataBit(bit5, sender.Checked, dFlags11)
+    End Sub
+    Private Sub chkBacktrackBank_CheckedChanged(sender As Object, e As EventArgs) Handles chkBacktrackBank.CheckedChanged
+        SetDataBit(bit6, sender.Checked, dFlags11)
+    End Sub
+    Private Sub lstAxeFxModel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstAxeFxModel.SelectedIndexChanged
+        ' The model code is the low nibble: 3, 6 or 7 for the three models.
+        SetData(dFlagsAxeFX, (Data(dFlagsAxeFX) And bit4to7) Or {3, 6, 7}(sender.SelectedIndex))
+    End Sub
+    Private Sub chkAxeFxTuner_CheckedChanged(sender As Object, e As EventArgs) Handles chkAxeFxTuner.CheckedChanged
+        SetDataBit(bit7, sender.Checked, dFlagsAxeFX)
+    End Sub
+    Private Sub chkAxeFxTempo_CheckedChanged(sender As Object, e As EventArgs) Handles chkAxeFxTempo.CheckedChanged
+        SetDataBit(bit6, sender.Checked, dFlagsAxeFX)
+    End Sub
+
+    ' MIDI message library
+    Private Sub butLibrary_Click(sender As Object, e As EventArgs) Handles butLibrary.Click
+        Dim frmLib As New frmLibrary
+        frmLib.MsgSize = MsgSize
+        frmLib.MsgData = MsgData
+        ' The dialog hands back new arrays on OK only.
+        If frmLib.ShowDialog(Me) = DialogResult.OK Then
+            MsgSize = frmLib.MsgSize
+            MsgData = frmLib.MsgData
+            bSettingsDirty = True
+        End If
+        frmLib.Dispose()
+    End Sub
+
 End Class
