@@ -784,19 +784,17 @@ Partial Public Class frmMain
             optBankRelay1On.CheckedChanged, optBankRelay2NC.CheckedChanged, optBankRelay2Off.CheckedChanged, optBankRelay2On.CheckedChanged,
             optBankRelay3NC.CheckedChanged, optBankRelay3Off.CheckedChanged, optBankRelay3On.CheckedChanged,
             optBankRelay4NC.CheckedChanged, optBankRelay4Off.CheckedChanged, optBankRelay4On.CheckedChanged
-        Dim intIndex As Integer
         ' Only the option that becomes checked writes.
-        If sender.Checked Then
-            intIndex = Array.IndexOf({optBankRelay1NC, optBankRelay1Off, optBankRelay1On, optBankRelay2NC, optBankRelay2Off, optBankRelay2On,
-                                      optBankRelay3NC, optBankRelay3Off, optBankRelay3On, optBankRelay4NC, optBankRelay4Off, optBankRelay4On}, sender)
-            SetRelay(dBankRelay0 + scrBank.Value, intIndex \ 3 + 1, intIndex Mod 3)
-        End If
+        If sender.Checked Then SetRelay(dBankRelay0 + scrBank.Value, sender)
     End Sub
-    ' Sets relay 1 to 4 of a relay byte to No Change (0), Off (1) or On (2), by the rule in
-    ' DisplayBank's comment. The other relays' bits stay.
-    Private Sub SetRelay(intAddress As Integer, intRelay As Integer, intState As Integer)
-        SetDataBit(2 ^ (intRelay + 3), intState <> 0, intAddress)
-        SetDataBit(2 ^ (intRelay - 1), intState = 2, intAddress)
+    ' Sets the relay of a relay option (optBankRelay2Off is relay 2, Off) in a relay byte, by the
+    ' rule in DisplayBank's comment. The other relays' bits stay.
+    Private Sub SetRelay(intAddress As Integer, optRelay As RadioButton)
+        Dim intRelay As Integer
+
+        intRelay = Val(Mid(optRelay.Name, InStr(optRelay.Name, "Relay") + 5, 1))
+        SetDataBit(2 ^ (intRelay + 3), Not optRelay.Name.EndsWith("NC"), intAddress)
+        SetDataBit(2 ^ (intRelay - 1), optRelay.Name.EndsWith("On"), intAddress)
     End Sub
     Private Sub chkBankLib1_CheckedChanged(sender As Object, e As EventArgs) Handles chkBankLib1.CheckedChanged, spnBankLib1.ValueChanged
         ' The low nibble is the 1st library message, 0 while unchecked.
@@ -915,12 +913,7 @@ Partial Public Class frmMain
             optEffectRelay1On.CheckedChanged, optEffectRelay2NC.CheckedChanged, optEffectRelay2Off.CheckedChanged, optEffectRelay2On.CheckedChanged,
             optEffectRelay3NC.CheckedChanged, optEffectRelay3Off.CheckedChanged, optEffectRelay3On.CheckedChanged,
             optEffectRelay4NC.CheckedChanged, optEffectRelay4Off.CheckedChanged, optEffectRelay4On.CheckedChanged
-        Dim intIndex As Integer
-        If sender.Checked Then
-            intIndex = Array.IndexOf({optEffectRelay1NC, optEffectRelay1Off, optEffectRelay1On, optEffectRelay2NC, optEffectRelay2Off, optEffectRelay2On,
-                                      optEffectRelay3NC, optEffectRelay3Off, optEffectRelay3On, optEffectRelay4NC, optEffectRelay4Off, optEffectRelay4On}, sender)
-            SetRelay(EffectAddress(IIf(chkEffectOffRelays.Checked, 4, 5)), intIndex \ 3 + 1, intIndex Mod 3)
-        End If
+        If sender.Checked Then SetRelay(EffectAddress(IIf(chkEffectOffRelays.Checked, 4, 5)), sender)
     End Sub
     ' Effect modes, as DisplayEffect reads them
     Private Sub chkEffectMode_CheckedChanged(sender As Object, e As EventArgs) Handles chkEffectMomentary.CheckedChanged, chkEffectSendAfterPC.CheckedChanged,
@@ -1078,12 +1071,7 @@ Partial Public Class frmMain
             optCustomRelay1On.CheckedChanged, optCustomRelay2NC.CheckedChanged, optCustomRelay2Off.CheckedChanged, optCustomRelay2On.CheckedChanged,
             optCustomRelay3NC.CheckedChanged, optCustomRelay3Off.CheckedChanged, optCustomRelay3On.CheckedChanged,
             optCustomRelay4NC.CheckedChanged, optCustomRelay4Off.CheckedChanged, optCustomRelay4On.CheckedChanged
-        Dim intIndex As Integer
-        If sender.Checked Then
-            intIndex = Array.IndexOf({optCustomRelay1NC, optCustomRelay1Off, optCustomRelay1On, optCustomRelay2NC, optCustomRelay2Off, optCustomRelay2On,
-                                      optCustomRelay3NC, optCustomRelay3Off, optCustomRelay3On, optCustomRelay4NC, optCustomRelay4Off, optCustomRelay4On}, sender)
-            SetRelay(dCustomCcVal0 + (scrCustomRelay.Value * 2) + 1, intIndex \ 3 + 1, intIndex Mod 3)
-        End If
+        If sender.Checked Then SetRelay(dCustomCcVal0 + (scrCustomRelay.Value * 2) + 1, sender)
     End Sub
     Private Sub chkCustomLast_CheckedChanged(sender As Object, e As EventArgs) Handles chkCustomLast.CheckedChanged
         SetDataBit(bit7, sender.Checked, dFlags11)
