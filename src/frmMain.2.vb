@@ -313,6 +313,8 @@ Partial Public Class frmMain
         optCustomMsgA.Checked = True
         optCustomMsgB.Checked = False
         scrCustomRelay.Value = 0
+        ' A moved selector runs its Display routine, which turns writes on again.
+        bSetData = False
         lstTapFsw.SelectedIndex = 0
         lstTapCount.SelectedIndex = 0
         lstAxeFxModel.SelectedIndex = 0

@@ -49,6 +49,23 @@ Public Class FileTests
         f.Dispose()
     End Sub
 
+    ' A moved selector must not let ShowSettings write over what Open just read.
+    <Fact>
+    Sub OpenAfterMovingASelectorShowsAndSavesTheFilesValues()
+        Dim file = WriteEep(Ui.Record(4, 5), Ui.Record(361, 7, 3), Ui.Record(396, &H47))
+        Dim f = Ui.NewForm()
+        f.scrPatch.Value = 1
+        Ui.Answer(Sub() f.OpenToolStripMenuItem.PerformClick(), file)
+        Assert.True(f.chkMidiLSB.Checked)
+        Assert.Equal(5D, f.spnMidiLSB.Value)
+        Assert.Equal("Shifted Fsw #2", f.lstTapFsw.Text)
+        Assert.Equal("3 presses", f.lstTapCount.Text)
+        Assert.Equal(2, f.lstAxeFxModel.SelectedIndex)
+        Dim saved = Ui.Saved(f)
+        Assert.Equal({5, 7, 3, &H47}, {saved(4), saved(361), saved(362), saved(396)}.Select(Function(b) CInt(b)))
+        f.Dispose()
+    End Sub
+
     ' Each kind of bad line asks, and No drops the whole read back to the defaults.
     <Theory>
     <InlineData(":010002")>
