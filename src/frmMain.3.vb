@@ -29,7 +29,7 @@ Partial Public Class frmMain
                     Dim Index As Integer ' first address
                     Dim JustAfter As Integer
                     Dim ArrayIndex As Integer ' first address to be written to array
-                    Dim objFileIn As New StreamReader(OpenFileDialog1.FileName)
+                    Using objFileIn As New StreamReader(OpenFileDialog1.FileName)
                     While objFileIn.Peek() <> -1
                         StrIn = (Trim(objFileIn.ReadLine()))
                         ' The end-of-file record stops reading, and anything after it is ignored.
@@ -181,12 +181,13 @@ Partial Public Class frmMain
                             End If
                         End If
                     End While
-                    objFileIn.Close()
+                    End Using
                     ' On abort the partly read values are replaced by defaults again, and the
-                    ' title loses the file name.
+                    ' title and Save lose the file name.
                     If bAbortRead Then
                         ' clear paramters
                         LoadDefaults()
+                        strFileNow = ""
                         Me.Text = My.Application.Info.ProductName
                     Else
                         Me.Text = My.Application.Info.ProductName & ":  " & FilenameOnly(OpenFileDialog1.FileName)
@@ -555,8 +556,8 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Returns False only on Cancel, which callers take as a signal to stop. No discards the
-    ''' changes.
+    ''' Returns False on Cancel, or on Yes when Save As saves nothing, which callers take as a
+    ''' signal to stop. No discards the changes.
     ''' </summary>
     Private Function SaveIfDirty() As Boolean
         If bSettingsDirty Then
@@ -567,7 +568,7 @@ Partial Public Class frmMain
                     Return False
                 Case Windows.Forms.DialogResult.Yes
                     MenuFileSaveAs()
-                    Return True
+                    Return Not bSettingsDirty
                 Case Else
                     Return True
             End Select

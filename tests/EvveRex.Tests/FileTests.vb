@@ -46,6 +46,10 @@ Public Class FileTests
         Assert.Equal(1D, f.spnMidiChan.Value)
         Assert.Equal(25D, f.spnEffectCCaNum.Value)
         Assert.Equal(Product, f.Text)
+        ' The dropped file is not the one Save writes to: Save asks for a name.
+        Dim before = IO.File.ReadAllText(file)
+        Ui.Answer(Sub() f.SaveToolStripMenuItem.PerformClick())
+        Assert.Equal(before, IO.File.ReadAllText(file))
         f.Dispose()
     End Sub
 
@@ -107,6 +111,10 @@ Public Class FileTests
         Dim f = Ui.NewForm()
         f.spnMidiChan.Value = 5
         Ui.Answer(Sub() f.NewToolStripMenuItem.PerformClick(), "Cancel")
+        Assert.Equal(5D, f.spnMidiChan.Value)
+        ' Yes, then cancelling Save As, keeps the changes too.
+        Ui.Answer(Sub() f.NewToolStripMenuItem.PerformClick(), "Yes")
+        Assert.Equal(2, Ui.Answered.Count)
         Assert.Equal(5D, f.spnMidiChan.Value)
         Ui.Answer(Sub() f.NewToolStripMenuItem.PerformClick(), "No")
         Assert.Equal(1D, f.spnMidiChan.Value)
