@@ -549,7 +549,7 @@ Partial Class frmMain
         Me.labPatch.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.labPatch.Location = New System.Drawing.Point(148, 20)
         Me.labPatch.Name = "labPatch"
-        Me.labPatch.Size = New System.Drawing.Size(dPatchFx1, 19)
+        Me.labPatch.Size = New System.Drawing.Size(130, 19)
         Me.labPatch.TabIndex = 9
         Me.labPatch.Text = "Patch A1-1"
         Me.labPatch.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -558,7 +558,7 @@ Partial Class frmMain
         '
         Me.Label8.Location = New System.Drawing.Point(22, 20)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(dPatchFx1, 19)
+        Me.Label8.Size = New System.Drawing.Size(130, 19)
         Me.Label8.TabIndex = 7
         Me.Label8.Text = "Select MFC Patch"
         Me.ToolTip1.SetToolTip(Me.Label8, "Select one of the MFC's 125 patches")
@@ -567,7 +567,7 @@ Partial Class frmMain
         '
         Me.scrPatch.LargeChange = 5
         Me.scrPatch.Location = New System.Drawing.Point(25, 39)
-        Me.scrPatch.Maximum = bit7
+        Me.scrPatch.Maximum = 128
         Me.scrPatch.Name = "scrPatch"
         Me.scrPatch.Size = New System.Drawing.Size(253, 19)
         Me.scrPatch.TabIndex = 8
@@ -594,7 +594,7 @@ Partial Class frmMain
         Me.pnlBanks.Controls.Add(Me.GroupBox6)
         Me.pnlBanks.Location = New System.Drawing.Point(25, 20)
         Me.pnlBanks.Name = "pnlBanks"
-        Me.pnlBanks.Size = New System.Drawing.Size(514, dPedalPanicVal)
+        Me.pnlBanks.Size = New System.Drawing.Size(514, 376)
         Me.pnlBanks.TabIndex = 39
         '
         'grpBankMsg
@@ -623,7 +623,7 @@ Partial Class frmMain
         'SpnBankLib2
         '
         Me.SpnBankLib2.Enabled = False
-        Me.SpnBankLib2.Location = New System.Drawing.Point(dPatchFx1, 69)
+        Me.SpnBankLib2.Location = New System.Drawing.Point(130, 69)
         Me.SpnBankLib2.Maximum = New Decimal(New Integer() {15, 0, 0, 0})
         Me.SpnBankLib2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.SpnBankLib2.Name = "SpnBankLib2"
@@ -644,7 +644,7 @@ Partial Class frmMain
         'spnBankLib1
         '
         Me.spnBankLib1.Enabled = False
-        Me.spnBankLib1.Location = New System.Drawing.Point(dPatchFx1, 42)
+        Me.spnBankLib1.Location = New System.Drawing.Point(130, 42)
         Me.spnBankLib1.Maximum = New Decimal(New Integer() {15, 0, 0, 0})
         Me.spnBankLib1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.spnBankLib1.Name = "spnBankLib1"
@@ -656,7 +656,7 @@ Partial Class frmMain
         '
         Me.Label16.Location = New System.Drawing.Point(-3, 0)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(dPatchFx1, 19)
+        Me.Label16.Size = New System.Drawing.Size(130, 19)
         Me.Label16.TabIndex = 23
         Me.Label16.Text = "Select Bank"
         Me.ToolTip1.SetToolTip(Me.Label16, "Select one of the MFC's 25 patch banks")
@@ -763,7 +763,7 @@ Partial Class frmMain
         Me.labBank.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.labBank.Location = New System.Drawing.Point(123, 0)
         Me.labBank.Name = "labBank"
-        Me.labBank.Size = New System.Drawing.Size(dPatchFx1, 19)
+        Me.labBank.Size = New System.Drawing.Size(130, 19)
         Me.labBank.TabIndex = 25
         Me.labBank.Text = "Bank A1"
         Me.labBank.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -796,7 +796,7 @@ Partial Class frmMain
         Me.optBankRelay2Off.Location = New System.Drawing.Point(126, 22)
         Me.optBankRelay2Off.Name = "optBankRelay2Off"
         Me.optBankRelay2Off.Size = New System.Drawing.Size(40, 19)
-        Me.optBankRelay2Off.TabIndex = bit5
+        Me.optBankRelay2Off.TabIndex = 32
         Me.optBankRelay2Off.Text = "Off"
         Me.optBankRelay2Off.UseVisualStyleBackColor = True
         '
@@ -1297,7 +1297,7 @@ Partial Class frmMain
         Me.chkMeGroup3.Location = New System.Drawing.Point(111, 29)
         Me.chkMeGroup3.Name = "chkMeGroup3"
         Me.chkMeGroup3.Size = New System.Drawing.Size(70, 19)
-        Me.chkMeGroup3.TabIndex = bit6
+        Me.chkMeGroup3.TabIndex = 64
         Me.chkMeGroup3.Text = "Group 3"
         Me.chkMeGroup3.UseVisualStyleBackColor = True
         '
@@ -1652,7 +1652,7 @@ Partial Class frmMain
         Me.spnCustLib6.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.spnCustLib6.Name = "spnCustLib6"
         Me.spnCustLib6.Size = New System.Drawing.Size(63, 21)
-        Me.spnCustLib6.TabIndex = bit7
+        Me.spnCustLib6.TabIndex = 128
         Me.spnCustLib6.Value = New Decimal(New Integer() {1, 0, 0, 0})
         Me.spnCustLib6.Visible = False
         '
@@ -1773,7 +1773,7 @@ Partial Class frmMain
         Me.chkCustomCcNum.AutoSize = True
         Me.chkCustomCcNum.Checked = True
         Me.chkCustomCcNum.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.chkCustomCcNum.Location = New System.Drawing.Point(bit6, 50)
+        Me.chkCustomCcNum.Location = New System.Drawing.Point(64, 50)
         Me.chkCustomCcNum.Name = "chkCustomCcNum"
         Me.chkCustomCcNum.Size = New System.Drawing.Size(90, 19)
         Me.chkCustomCcNum.TabIndex = 102
@@ -1792,7 +1792,7 @@ Partial Class frmMain
         Me.grpCustomRelays.Controls.Add(Me.GroupBox18)
         Me.grpCustomRelays.Location = New System.Drawing.Point(264, 17)
         Me.grpCustomRelays.Name = "grpCustomRelays"
-        Me.grpCustomRelays.Size = New System.Drawing.Size(236, dTapFswNum)
+        Me.grpCustomRelays.Size = New System.Drawing.Size(236, 361)
         Me.grpCustomRelays.TabIndex = 120
         Me.grpCustomRelays.TabStop = False
         Me.grpCustomRelays.Text = " Relays "
@@ -1803,7 +1803,7 @@ Partial Class frmMain
         Me.labCustomRelay.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.labCustomRelay.Location = New System.Drawing.Point(92, 25)
         Me.labCustomRelay.Name = "labCustomRelay"
-        Me.labCustomRelay.Size = New System.Drawing.Size(dPatchFx1, 19)
+        Me.labCustomRelay.Size = New System.Drawing.Size(130, 19)
         Me.labCustomRelay.TabIndex = 123
         Me.labCustomRelay.Text = "No Footswitch"
         Me.labCustomRelay.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -1812,7 +1812,7 @@ Partial Class frmMain
         '
         Me.Label13.Location = New System.Drawing.Point(10, 25)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(dPatchFx1, 19)
+        Me.Label13.Size = New System.Drawing.Size(130, 19)
         Me.Label13.TabIndex = 121
         Me.Label13.Text = "Select Setting"
         Me.ToolTip1.SetToolTip(Me.Label13, "Select one of the custom presets")
@@ -1922,7 +1922,7 @@ Partial Class frmMain
         Me.GroupBox17.Location = New System.Drawing.Point(13, 143)
         Me.GroupBox17.Name = "GroupBox17"
         Me.GroupBox17.Size = New System.Drawing.Size(209, 61)
-        Me.GroupBox17.TabIndex = bit7
+        Me.GroupBox17.TabIndex = 128
         Me.GroupBox17.TabStop = False
         Me.GroupBox17.Text = " Relay #2"
         '
@@ -1942,7 +1942,7 @@ Partial Class frmMain
         Me.optCustomRelay2Off.Location = New System.Drawing.Point(109, 22)
         Me.optCustomRelay2Off.Name = "optCustomRelay2Off"
         Me.optCustomRelay2Off.Size = New System.Drawing.Size(40, 19)
-        Me.optCustomRelay2Off.TabIndex = dPatchFx1
+        Me.optCustomRelay2Off.TabIndex = 130
         Me.optCustomRelay2Off.Text = "Off"
         Me.optCustomRelay2Off.UseVisualStyleBackColor = True
         '
@@ -2255,7 +2255,7 @@ Partial Class frmMain
         'spnWaitAfterPC
         '
         Me.spnWaitAfterPC.Location = New System.Drawing.Point(18, 113)
-        Me.spnWaitAfterPC.Maximum = New Decimal(New Integer() {dBankRelay0, 0, 0, 0})
+        Me.spnWaitAfterPC.Maximum = New Decimal(New Integer() {255, 0, 0, 0})
         Me.spnWaitAfterPC.Name = "spnWaitAfterPC"
         Me.spnWaitAfterPC.Size = New System.Drawing.Size(63, 21)
         Me.spnWaitAfterPC.TabIndex = 148
@@ -2572,7 +2572,7 @@ Partial Class frmMain
         '
         Me.lstMfcVersion.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.lstMfcVersion.FormattingEnabled = True
-        Me.lstMfcVersion.Location = New System.Drawing.Point(dPatchFx1, 48)
+        Me.lstMfcVersion.Location = New System.Drawing.Point(130, 48)
         Me.lstMfcVersion.Name = "lstMfcVersion"
         Me.lstMfcVersion.Size = New System.Drawing.Size(82, 21)
         Me.lstMfcVersion.TabIndex = 143

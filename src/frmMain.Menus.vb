@@ -475,7 +475,7 @@ Partial Public Class frmMain
         str = str &
             "This is GM Arts MFC TB-12 Editor version " &
             My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor &
-            IIf(True, " Beta", "") & vbLf &
+            IIf(IS_BETA, " Beta", "") & vbLf &
             vbLf
         ' The settings version shown comes from the first two bytes of the current image.
         str = str &

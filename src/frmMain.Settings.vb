@@ -83,7 +83,7 @@ Partial Public Class frmMain
         Data(1) = 1 ' Revision number
         Data(2) = 0 ' Midi Channel
         Data(3) = 0 ' Midi Bank MSB (bit7 = disable)
-        Data(4) = dBankRelay0 ' Midi Bank LSB (bit7 = disable)
+        Data(4) = 255 ' Midi Bank LSB (bit7 = disable)
 
         ' Patches
         For intLoop = 0 To 124
@@ -108,26 +108,26 @@ Partial Public Class frmMain
         Data(dCcFx0) = 25 ' Effect CC ON/OFF
         Data(281) = 0 ' Effect CC Off
         Data(282) = 127 ' Effect CC On
-        Data(283) = dBankRelay0 ' Effect Relays Off
+        Data(283) = 255 ' Effect Relays Off
         Data(284) = 0 ' Effect Library Off
         Data(285) = 0 ' Effect Library On
 
         Data(286) = 26 ' Effect CC ON/OFF
         Data(287) = 0 ' Effect CC Off
         Data(288) = 127 ' Effect CC On
-        Data(289) = dBankRelay0 ' Effect Relays Off
+        Data(289) = 255 ' Effect Relays Off
         Data(290) = 0 ' Effect Library Off
         Data(291) = 0 ' Effect Library On
 
         Data(292) = 36 ' Effect CC ON/OFF
         Data(293) = 127 ' Effect CC Off
         Data(294) = 0 ' Effect CC On
-        Data(295) = dBankRelay0 ' Effect Relays Off
+        Data(295) = 255 ' Effect Relays Off
         Data(296) = 0 ' Effect Library Off
         Data(297) = 0 ' Effect Library On
 
         Data(298) = 29 ' Effect CC ON/OFF
-        Data(299) = dBankRelay0 ' Effect Relays OFF
+        Data(299) = 255 ' Effect Relays OFF
         Data(300) = 0 ' Effect Library Off
         Data(301) = 28 ' Effect CC Off
         Data(302) = 0 ' Effect CC On
@@ -136,47 +136,47 @@ Partial Public Class frmMain
         Data(304) = 18 ' Effect CC ON/OFF
         Data(305) = 0 ' Effect CC Off
         Data(306) = 127 ' Effect CC On
-        Data(307) = dBankRelay0 ' Effect Relays Off
+        Data(307) = 255 ' Effect Relays Off
         Data(308) = 0 ' Effect Library Off
         Data(309) = 0 ' Effect Library On
 
         Data(310) = 113 ' Effect CC ON/OFF
         Data(311) = 0 ' Effect CC Off
         Data(312) = 127 ' Effect CC On
-        Data(313) = dBankRelay0 ' Effect Relays Off
+        Data(313) = 255 ' Effect Relays Off
         Data(314) = 0 ' Effect Library Off
         Data(315) = 0 ' Effect Library On
 
         Data(316) = 27 ' Effect CC ON/OFF
         Data(317) = 0 ' Effect CC Off
         Data(318) = 127 ' Effect CC On
-        Data(319) = dBankRelay0 ' Effect Relays Off
+        Data(319) = 255 ' Effect Relays Off
         Data(320) = 0 ' Effect Library Off
         Data(321) = 0 ' Effect Library On
 
         Data(322) = 50 ' Effect CC ON/OFF
         Data(323) = 0 ' Effect CC Off
         Data(324) = 127 ' Effect CC On
-        Data(325) = dBankRelay0 ' Effect Relays Off
+        Data(325) = 255 ' Effect Relays Off
         Data(326) = 0 ' Effect Library Off
         Data(327) = 0 ' Effect Library On
 
         Data(328) = 17 ' Effect CC ON/OFF
         Data(329) = 127 ' Effect CC Off
         Data(330) = 0 ' Effect CC On
-        Data(331) = dBankRelay0 ' Effect Relays Off
+        Data(331) = 255 ' Effect Relays Off
         Data(332) = 0 ' Effect Library Off
         Data(333) = 0 ' Effect Library On
 
-        Data(334) = bit6 ' Effect CC ON/OFF
-        Data(335) = dBankRelay0 ' Effect Relays Off
+        Data(334) = 64 ' Effect CC ON/OFF
+        Data(335) = 255 ' Effect Relays Off
         Data(336) = 127 ' Effect CC Off
         Data(337) = 65 ' Effect CC On
         Data(338) = 0 ' Effect Library Off
         Data(339) = 127 ' Effect Library On
 
         Data(340) = 29 ' Effect CC ON/OFF
-        Data(341) = dBankRelay0 ' Effect Relays Off
+        Data(341) = 255 ' Effect Relays Off
         Data(342) = 127 ' Effect Library Off
         Data(343) = 28 ' Effect CC Off
         Data(344) = 0 ' Effect CC On
@@ -185,14 +185,14 @@ Partial Public Class frmMain
         Data(346) = 69 ' Effect CC ON/OFF
         Data(347) = 127 ' Effect CC Off
         Data(348) = 0 ' Effect CC On
-        Data(349) = dBankRelay0 ' Effect Relays Off
+        Data(349) = 255 ' Effect Relays Off
         Data(350) = 0 ' Effect Library Off
         Data(351) = 0 ' Effect Library On
 
-        Data(352) = dBankRelay0 ' Effect user slot 11
+        Data(352) = 255 ' Effect user slot 11
         Data(353) = 0
         Data(354) = 0
-        Data(355) = dBankRelay0 ' Effect user slot 12
+        Data(355) = 255 ' Effect user slot 12
         Data(356) = 0
         Data(357) = 0
 
@@ -210,19 +210,19 @@ Partial Public Class frmMain
 
         Data(dPedalCcNum) = 7 ' Default pedal setup
         Data(369) = 4
-        Data(dPedalAfterPC) = dBankRelay0
+        Data(dPedalAfterPC) = 255
         Data(371) = 0
         Data(dPedalToeDead) = 5
         Data(373) = 5
         Data(dPedalHeelDead) = 5
         Data(375) = 5
-        Data(dPedalPanicVal) = dBankRelay0
+        Data(dPedalPanicVal) = 255
         Data(377) = 0
 
         Data(dCustomCcNum) = 16 ' Default custom messages
         Data(379) = 16
         Data(dCustomCcVal0) = 56
-        Data(381) = bit6
+        Data(381) = 64
         Data(382) = &H8
         Data(383) = 0
         Data(384) = 30
@@ -518,7 +518,7 @@ Partial Public Class frmMain
         bKeep = bSetData
         bSetData = False
         If Nib = 0 Then
-            bytValue = intData And dBankRelay0
+            bytValue = intData And bit0to3
         Else
             bytValue = intData >> 4
         End If
@@ -693,8 +693,8 @@ Partial Public Class frmMain
     ' Displaying if CC# 32 is not allowed
     Private Function NoCC32(CheckVal As Integer, LastVal As Integer) As Integer
         Dim bytValue As Integer
-        If CheckVal = (bit5) Then
-            If LastVal < bit5 Then
+        If CheckVal = 32 Then
+            If LastVal < 32 Then
                 bytValue = 33
             Else
                 bytValue = 31
@@ -720,7 +720,7 @@ Partial Public Class frmMain
             If bValue Then
                 Data(intDataAddress) = Data(intDataAddress) Or bytBitVal
             Else
-                Data(intDataAddress) = Data(intDataAddress) And (bytBitVal Xor dBankRelay0)
+                Data(intDataAddress) = Data(intDataAddress) And (bytBitVal Xor 255)
             End If
             bSettingsDirty = True
         End If
@@ -730,11 +730,11 @@ Partial Public Class frmMain
     ' Base Channel MSG
     Private Sub chkMidiMSB_CheckedChanged(sender As Object, e As EventArgs) Handles chkMidiMSB.CheckedChanged
         spnMidiMSB.Enabled = sender.Checked
-        SetData(3, IIf(sender.Checked, spnMidiMSB.Value, dBankRelay0))
+        SetData(3, IIf(sender.Checked, spnMidiMSB.Value, 255))
     End Sub
     Private Sub chkMidiLSB_CheckedChanged(sender As Object, e As EventArgs) Handles chkMidiLSB.CheckedChanged
         spnMidiLSB.Enabled = sender.Checked
-        SetData(4, IIf(sender.Checked, spnMidiLSB.Value, dBankRelay0))
+        SetData(4, IIf(sender.Checked, spnMidiLSB.Value, 255))
     End Sub
     Private Sub spnMidiChan_ValueChanged(sender As Object, e As EventArgs) Handles spnMidiChan.ValueChanged
         ' The spinner shows the channel as 1 to 16, but it is stored 0-based.
