@@ -131,15 +131,15 @@ Partial Public Class frmMain
                                                 Exit While
                                             End If
                                         End If
-                                    ElseIf Index = JustAfter And Index >= 2044 Then
+                                    ElseIf Index = JustAfter And Index >= PedalAdcMin Then
                                         ' some days there is no oasis...
                                         Select Case Index
-                                            Case 2044, 2046
+                                            Case PedalAdcMin, PedalAdcMax
                                                 PedalFullRange(0) = True
-                                            Case 2045, 2047
+                                            Case PedalAdcMin + 1, PedalAdcMax + 1
                                                 PedalFullRange(1) = True
                                         End Select
-                                    ElseIf Index >= dMsgData0 And JustAfter < 2044 Then
+                                    ElseIf Index >= dMsgData0 And JustAfter < PedalAdcMin Then
                                         ' MsgData
                                         ArrayIndex = 9
                                         For i As Integer = Index To JustAfter
@@ -281,7 +281,7 @@ Partial Public Class frmMain
 
         ' even though these are beyond the mapped RAM, we need to
         ' output ALL values.
-        If mfc <> 1 Then
+        If mfc <> v1p5 Then
             PrevInd = dBankRelay0 + 24
             ' 255..279 is 25 bytes: a 16-byte record at 255 and a 9-byte one at 271.
             For sI = dBankRelay0 To dBankRelay0 + 24 Step 16
@@ -290,25 +290,25 @@ Partial Public Class frmMain
         End If
 
         PrevInd = 362
-        For sI = 280 To 362 Step 16
+        For sI = dCcFx0 To 362 Step 16
             If SaveEep(sI, PrevInd, objFileOut, Data) Then Exit For
         Next
 
-        If mfc <> 1 Then
+        If mfc <> v1p5 Then
             PrevInd = 367
-            For sI = 363 To 367 Step 16
+            For sI = dMeGroupFx12 To 367 Step 16
                 If SaveEep(sI, PrevInd, objFileOut, Data) Then Exit For
             Next
         End If
 
         PrevInd = 367 + 8
-        For sI = 368 To 367 + 8 Step 16
+        For sI = dPedalCcNum To 367 + 8 Step 16
             If SaveEep(sI, PrevInd, objFileOut, Data) Then Exit For
         Next
 
-        If mfc <> 1 Then
+        If mfc <> v1p5 Then
             PrevInd = 393
-            For sI = 376 To 393 Step 16
+            For sI = dPedalPanicVal To 393 Step 16
                 If SaveEep(sI, PrevInd, objFileOut, Data) Then Exit For
             Next
         End If
@@ -317,11 +317,11 @@ Partial Public Class frmMain
         ' index 2 and 28 for index 3. With no selection (-1), PrevInd stays 393 and nothing is
         ' written here.
         Select Case mfc
-            Case 0, 1
+            Case v1p1, v1p5
                 PrevInd = dWaitAfterPC
-            Case 2
+            Case v2p1
                 PrevInd = dFlagsAxeFX
-            Case 3
+            Case v2p2
                 PrevInd = 393 + 28
         End Select
         For sI = dFlags11 To PrevInd Step 16
@@ -329,7 +329,7 @@ Partial Public Class frmMain
         Next
 
         'SysEx
-        If mfc = 3 Then
+        If mfc = v2p2 Then
             For sI = 0 To 15 - 1 Step 16
                 ' ArrayOffset maps the EEPROM address back to the array index, so MsgSize(0) is
                 ' written at address 1774.
@@ -346,15 +346,15 @@ Partial Public Class frmMain
             ' The reader keys only on their addresses.
             If PedalFullRange(sI) Then
                 CheckSumStr = "01" &
-                    Val2HexPair((2044 + sI) \ 256) &
-                    Val2HexPair((2044 + sI) And 255) &
+                    Val2HexPair((PedalAdcMin + sI) \ 256) &
+                    Val2HexPair((PedalAdcMin + sI) And 255) &
                     "0000"
                 CheckSumStr = CheckSumStr & CheckSum(CheckSumStr)
                 objFileOut.WriteLine(":" & CheckSumStr)
 
                 CheckSumStr = "01" &
-                    Val2HexPair((2046 + sI) \ 256) &
-                    Val2HexPair((2046 + sI) And 255) &
+                    Val2HexPair((PedalAdcMax + sI) \ 256) &
+                    Val2HexPair((PedalAdcMax + sI) And 255) &
                     "00FF"
                 CheckSumStr = CheckSumStr & CheckSum(CheckSumStr)
                 objFileOut.WriteLine(":" & CheckSumStr)

@@ -71,7 +71,7 @@ Partial Public Class frmMain
         lstMfcVersion.Items.Add("MFC v2.2")
         ' The item order matters: the change handler treats index 1 (v1.5) as the limited version,
         ' indexes 2 and 3 as Axe-Fx capable, and only index 3 as having library and bank messages.
-        lstMfcVersion.SelectedIndex = 3
+        lstMfcVersion.SelectedIndex = v2p2
     End Sub
 
     ' Default MFC settings
@@ -81,14 +81,14 @@ Partial Public Class frmMain
         ' General
         Data(0) = 1 ' Version number
         Data(1) = 1 ' Revision number
-        Data(2) = 0 ' Midi Channel
-        Data(3) = 0 ' Midi Bank MSB (bit7 = disable)
-        Data(4) = 255 ' Midi Bank LSB (bit7 = disable)
+        Data(dMidiChan) = 0 ' Midi Channel
+        Data(dMidiMSB) = 0 ' Midi Bank MSB (bit7 = disable)
+        Data(dMidiLSB) = 255 ' Midi Bank LSB (bit7 = disable)
 
         ' Patches
         For intLoop = 0 To 124
             ' The default program number for patch n is n, for 125 patches (0 to 124).
-            Data(5 + intLoop) = intLoop ' Patch numbers
+            Data(dPatchNum0 + intLoop) = intLoop ' Patch numbers
             Data(dPatchFx1 + intLoop) = 0 ' Patch effects
         Next intLoop
 
@@ -267,32 +267,32 @@ Partial Public Class frmMain
 
         intVer = sender.SelectedIndex
         ' Axe Fx
-        grpAxeFx.Visible = (intVer = 2) Or (intVer = 3)
-        grpBankMsg.Visible = (intVer = 3)
-        butLibrary.Visible = (intVer = 3)
+        grpAxeFx.Visible = (intVer = v2p1) Or (intVer = v2p2)
+        grpBankMsg.Visible = (intVer = v2p2)
+        butLibrary.Visible = (intVer = v2p2)
         ' Backtracking
-        grpBacktracking.Visible = (intVer <> 1)
+        grpBacktracking.Visible = (intVer <> v1p5)
         ' Banks
-        pnlBanks.Visible = (intVer <> 1)
-        tabBanks.BackColor = IIf(intVer = 1, SystemColors.Control, SystemColors.Window)
+        pnlBanks.Visible = (intVer <> v1p5)
+        tabBanks.BackColor = IIf(intVer = v1p5, SystemColors.Control, SystemColors.Window)
 
         ' Custom
-        pnlCustom.Visible = (intVer <> 1)
-        tabCustom.BackColor = IIf(intVer = 1, SystemColors.Control, SystemColors.Window)
+        pnlCustom.Visible = (intVer <> v1p5)
+        tabCustom.BackColor = IIf(intVer = v1p5, SystemColors.Control, SystemColors.Window)
 
         ' Pedal
-        pnlPedalPanic.Visible = (intVer <> 1)
+        pnlPedalPanic.Visible = (intVer <> v1p5)
 
         ' Effects
-        grpMeGroups.Visible = (intVer <> 1) And (scrEffect.Value <= 8 Or scrEffect.Value = 10)
-        chkEffectCCbRelays.Visible = (intVer <> 1)
+        grpMeGroups.Visible = (intVer <> v1p5) And (scrEffect.Value <= 8 Or scrEffect.Value = 10)
+        chkEffectCCbRelays.Visible = (intVer <> v1p5)
         ' A hidden option is also unchecked, so its state does not stay set under a version
         ' without it.
         If Not chkEffectCCbRelays.Visible Then chkEffectCCbRelays.Checked = False
 
-        chkEffectLibrary.Visible = (intVer = 3)
+        chkEffectLibrary.Visible = (intVer = v2p2)
         If Not chkEffectLibrary.Visible Then chkEffectLibrary.Checked = False
-        chkCustomLibrary.Visible = (intVer = 3)
+        chkCustomLibrary.Visible = (intVer = v2p2)
         If Not chkCustomLibrary.Visible Then chkCustomLibrary.Checked = False
 
     End Sub
@@ -321,11 +321,11 @@ Partial Public Class frmMain
 
 
         ' Midi
-        spnMidiChan.Value = Data(2) + 1
-        chkMidiMSB.Checked = Data(3) < bit7
-        If chkMidiMSB.Checked Then spnMidiMSB.Value = Data(3)
-        chkMidiLSB.Checked = Data(4) < bit7
-        If chkMidiLSB.Checked Then spnMidiLSB.Value = Data(4)
+        spnMidiChan.Value = Data(dMidiChan) + 1
+        chkMidiMSB.Checked = Data(dMidiMSB) < bit7
+        If chkMidiMSB.Checked Then spnMidiMSB.Value = Data(dMidiMSB)
+        chkMidiLSB.Checked = Data(dMidiLSB) < bit7
+        If chkMidiLSB.Checked Then spnMidiLSB.Value = Data(dMidiLSB)
 
         ' Patch
         DisplayPatch()
@@ -353,18 +353,18 @@ Partial Public Class frmMain
         intPtNum = scrPatch.Value
 
         bSetData = False
-        spnMidiPC.Value = Data(5 + intPtNum) And bit0to6
-        chkPatchF1.Checked = ((Data(dPatchFx1 + intPtNum) And Convert.ToByte("00000001", 2)) <> 0)
-        chkPatchF2.Checked = ((Data(dPatchFx1 + intPtNum) And Convert.ToByte("00000010", 2)) <> 0)
-        chkPatchF3.Checked = ((Data(dPatchFx1 + intPtNum) And Convert.ToByte("00000100", 2)) <> 0)
-        chkPatchF4.Checked = ((Data(dPatchFx1 + intPtNum) And Convert.ToByte("00001000", 2)) <> 0)
-        chkPatchF5.Checked = ((Data(dPatchFx1 + intPtNum) And Convert.ToByte("00010000", 2)) <> 0)
+        spnMidiPC.Value = Data(dPatchNum0 + intPtNum) And bit0to6
+        chkPatchF1.Checked = ((Data(dPatchFx1 + intPtNum) And bit0) <> 0)
+        chkPatchF2.Checked = ((Data(dPatchFx1 + intPtNum) And bit1) <> 0)
+        chkPatchF3.Checked = ((Data(dPatchFx1 + intPtNum) And bit2) <> 0)
+        chkPatchF4.Checked = ((Data(dPatchFx1 + intPtNum) And bit3) <> 0)
+        chkPatchF5.Checked = ((Data(dPatchFx1 + intPtNum) And bit4) <> 0)
         chkPatchF6.Checked = ((Data(dPatchFx1 + intPtNum) And bit5) <> 0)
         chkPatchF7.Checked = ((Data(dPatchFx1 + intPtNum) And bit6) <> 0)
         chkPatchF8.Checked = ((Data(dPatchFx1 + intPtNum) And bit7) <> 0)
         ' The patch's program byte keeps its program number in bits 0-6, and bit7 is the effect 9
         ' flag. Bits 0-7 of the dPatchFx1 byte are effects 1 to 8.
-        chkPatchF9.Checked = ((Data(5 + intPtNum) And bit7) <> 0)
+        chkPatchF9.Checked = ((Data(dPatchNum0 + intPtNum) And bit7) <> 0)
         bSetData = True
     End Sub
     ' Display bank settings
@@ -379,18 +379,18 @@ Partial Public Class frmMain
         ' changed, and when it is clear the relay is not changed (NC). The low nibble bit k - 1
         ' then picks on (1) or off (0). For example, "11110000" sets all four relays off, and
         ' "00100010" sets relay 2 on and leaves the others unchanged.
-        optBankRelay1NC.Checked = (bytVal And Convert.ToByte("00010000", 2)) = 0
-        optBankRelay1Off.Checked = ((bytVal And Convert.ToByte("00010000", 2)) <> 0) And ((bytVal And Convert.ToByte("00000001", 2)) = 0)
-        optBankRelay1On.Checked = ((bytVal And Convert.ToByte("00010000", 2)) <> 0) And ((bytVal And Convert.ToByte("00000001", 2)) <> 0)
+        optBankRelay1NC.Checked = (bytVal And bit4) = 0
+        optBankRelay1Off.Checked = ((bytVal And bit4) <> 0) And ((bytVal And bit0) = 0)
+        optBankRelay1On.Checked = ((bytVal And bit4) <> 0) And ((bytVal And bit0) <> 0)
         optBankRelay2NC.Checked = (bytVal And bit5) = 0
-        optBankRelay2Off.Checked = ((bytVal And bit5) <> 0) And ((bytVal And Convert.ToByte("00000010", 2)) = 0)
-        optBankRelay2On.Checked = ((bytVal And bit5) <> 0) And ((bytVal And Convert.ToByte("00000010", 2)) <> 0)
+        optBankRelay2Off.Checked = ((bytVal And bit5) <> 0) And ((bytVal And bit1) = 0)
+        optBankRelay2On.Checked = ((bytVal And bit5) <> 0) And ((bytVal And bit1) <> 0)
         optBankRelay3NC.Checked = (bytVal And bit6) = 0
-        optBankRelay3Off.Checked = ((bytVal And bit6) <> 0) And ((bytVal And Convert.ToByte("00000100", 2)) = 0)
-        optBankRelay3On.Checked = ((bytVal And bit6) <> 0) And ((bytVal And Convert.ToByte("00000100", 2)) <> 0)
+        optBankRelay3Off.Checked = ((bytVal And bit6) <> 0) And ((bytVal And bit2) = 0)
+        optBankRelay3On.Checked = ((bytVal And bit6) <> 0) And ((bytVal And bit2) <> 0)
         optBankRelay4NC.Checked = (bytVal And bit7) = 0
-        optBankRelay4Off.Checked = ((bytVal And bit7) <> 0) And ((bytVal And Convert.ToByte("00001000", 2)) = 0)
-        optBankRelay4On.Checked = ((bytVal And bit7) <> 0) And ((bytVal And Convert.ToByte("00001000", 2)) <> 0)
+        optBankRelay4Off.Checked = ((bytVal And bit7) <> 0) And ((bytVal And bit3) = 0)
+        optBankRelay4On.Checked = ((bytVal And bit7) <> 0) And ((bytVal And bit3) <> 0)
 
         ' Bank's MIDI message
         bytVal = Data(dBankMidi0 + scrBank.Value)
@@ -672,7 +672,7 @@ Partial Public Class frmMain
         chkBacktrackBank.Checked = (Data(dFlags11) And bit6) <> 0
 
         ' AxeFx model
-        Select Case (Data(dFlagsAxeFX) And Convert.ToByte("00001111", 2))
+        Select Case (Data(dFlagsAxeFX) And bit0to3)
             Case 3
                 lstAxeFxModel.SelectedIndex = 0
             Case 6
@@ -730,21 +730,21 @@ Partial Public Class frmMain
     ' Base Channel MSG
     Private Sub chkMidiMSB_CheckedChanged(sender As Object, e As EventArgs) Handles chkMidiMSB.CheckedChanged
         spnMidiMSB.Enabled = sender.Checked
-        SetData(3, IIf(sender.Checked, spnMidiMSB.Value, 255))
+        SetData(dMidiMSB, IIf(sender.Checked, spnMidiMSB.Value, 255))
     End Sub
     Private Sub chkMidiLSB_CheckedChanged(sender As Object, e As EventArgs) Handles chkMidiLSB.CheckedChanged
         spnMidiLSB.Enabled = sender.Checked
-        SetData(4, IIf(sender.Checked, spnMidiLSB.Value, 255))
+        SetData(dMidiLSB, IIf(sender.Checked, spnMidiLSB.Value, 255))
     End Sub
     Private Sub spnMidiChan_ValueChanged(sender As Object, e As EventArgs) Handles spnMidiChan.ValueChanged
         ' The spinner shows the channel as 1 to 16, but it is stored 0-based.
-        SetData(2, sender.Value - 1)
+        SetData(dMidiChan, sender.Value - 1)
     End Sub
     Private Sub spnMidiMSB_ValueChanged(sender As Object, e As EventArgs) Handles spnMidiMSB.ValueChanged
-        SetData(3, sender.Value)
+        SetData(dMidiMSB, sender.Value)
     End Sub
     Private Sub spnMidiLSB_ValueChanged(sender As Object, e As EventArgs) Handles spnMidiLSB.ValueChanged
-        SetData(4, sender.Value)
+        SetData(dMidiLSB, sender.Value)
     End Sub
 
     ' Patch
@@ -822,7 +822,7 @@ Partial Public Class frmMain
                 labEffect.Text = "User Slot " & scrEffect.Value.ToString
         End Select
         labEffect.Refresh()
-        grpMeGroups.Visible = (lstMfcVersion.SelectedIndex <> 1) And (scrEffect.Value <= 8 Or scrEffect.Value = 10)
+        grpMeGroups.Visible = (lstMfcVersion.SelectedIndex <> v1p5) And (scrEffect.Value <= 8 Or scrEffect.Value = 10)
         ' Only F1 to F9 have mode bits.
         chkEffectMomentary.Enabled = scrEffect.Value <= 8
         chkEffectSendAfterPC.Enabled = scrEffect.Value <= 8
@@ -992,7 +992,7 @@ Partial Public Class frmMain
     ' Custom
     Private Sub optCustomMsgB_CheckedChanged(sender As Object, e As EventArgs) Handles optCustomMsgB.CheckedChanged
         ' Library messages for the 1st message only (on v2.2), relays for the 2nd only
-        chkCustomLibrary.Visible = optCustomMsgA.Checked And (lstMfcVersion.SelectedIndex = 3)
+        chkCustomLibrary.Visible = optCustomMsgA.Checked And (lstMfcVersion.SelectedIndex = v2p2)
         chkCustomRelays.Visible = optCustomMsgB.Checked
         DisplayCustom()
     End Sub

@@ -43,10 +43,8 @@ Partial Public Class frmMain
     'Pedal full range implementation must be set separately for each pedal
 
     'Constants used for pedal full range checkbox auto set
+    ' EEPROM addresses of pedal 1's minimum and maximum records; pedal 2's follow each one.
     Const PedalAdcMin As Integer = 2044
-    ''' <summary>
-    ''' The two limits are only 2 apart, so only a narrow band of readings is matched.
-    ''' </summary>
     Const PedalAdcMax As Integer = 2046
 
     'D refers to Data(x)
