@@ -37,7 +37,7 @@ Partial Class frmMain
         Me.pnlBanks = New System.Windows.Forms.Panel()
         Me.grpBankMsg = New System.Windows.Forms.GroupBox()
         Me.chkBankLib2 = New System.Windows.Forms.CheckBox()
-        Me.SpnBankLib2 = New System.Windows.Forms.NumericUpDown()
+        Me.spnBankLib2 = New System.Windows.Forms.NumericUpDown()
         Me.chkBankLib1 = New System.Windows.Forms.CheckBox()
         Me.spnBankLib1 = New System.Windows.Forms.NumericUpDown()
         Me.Label16 = New System.Windows.Forms.Label()
@@ -64,8 +64,8 @@ Partial Class frmMain
         Me.spnEffectLibOff = New System.Windows.Forms.NumericUpDown()
         Me.chkEffectLibrary = New System.Windows.Forms.CheckBox()
         Me.grpEffectRelays = New System.Windows.Forms.GroupBox()
-        Me.chkEffectOnRelays = New System.Windows.Forms.RadioButton()
-        Me.chkEffectOffRelays = New System.Windows.Forms.RadioButton()
+        Me.optEffectOnRelays = New System.Windows.Forms.RadioButton()
+        Me.optEffectOffRelays = New System.Windows.Forms.RadioButton()
         Me.GroupBox11 = New System.Windows.Forms.GroupBox()
         Me.optEffectRelay4On = New System.Windows.Forms.RadioButton()
         Me.optEffectRelay4Off = New System.Windows.Forms.RadioButton()
@@ -113,7 +113,7 @@ Partial Class frmMain
         Me.spnPedalCcDisable = New System.Windows.Forms.NumericUpDown()
         Me.chkPedalFullRange = New System.Windows.Forms.CheckBox()
         Me.Label17 = New System.Windows.Forms.Label()
-        Me.optPedalSendCcAfterPC = New System.Windows.Forms.CheckBox()
+        Me.chkPedalSendLastValue = New System.Windows.Forms.CheckBox()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.spnPedalDeadHeel = New System.Windows.Forms.NumericUpDown()
         Me.Label6 = New System.Windows.Forms.Label()
@@ -238,7 +238,7 @@ Partial Class frmMain
         Me.tabBanks.SuspendLayout()
         Me.pnlBanks.SuspendLayout()
         Me.grpBankMsg.SuspendLayout()
-        CType(Me.SpnBankLib2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.spnBankLib2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.spnBankLib1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox9.SuspendLayout()
         Me.GroupBox8.SuspendLayout()
@@ -600,7 +600,7 @@ Partial Class frmMain
         'grpBankMsg
         '
         Me.grpBankMsg.Controls.Add(Me.chkBankLib2)
-        Me.grpBankMsg.Controls.Add(Me.SpnBankLib2)
+        Me.grpBankMsg.Controls.Add(Me.spnBankLib2)
         Me.grpBankMsg.Controls.Add(Me.chkBankLib1)
         Me.grpBankMsg.Controls.Add(Me.spnBankLib1)
         Me.grpBankMsg.Location = New System.Drawing.Point(283, 69)
@@ -620,16 +620,16 @@ Partial Class frmMain
         Me.chkBankLib2.Text = "2nd Message"
         Me.chkBankLib2.UseVisualStyleBackColor = True
         '
-        'SpnBankLib2
+        'spnBankLib2
         '
-        Me.SpnBankLib2.Enabled = False
-        Me.SpnBankLib2.Location = New System.Drawing.Point(130, 69)
-        Me.SpnBankLib2.Maximum = New Decimal(New Integer() {15, 0, 0, 0})
-        Me.SpnBankLib2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.SpnBankLib2.Name = "SpnBankLib2"
-        Me.SpnBankLib2.Size = New System.Drawing.Size(63, 21)
-        Me.SpnBankLib2.TabIndex = 162
-        Me.SpnBankLib2.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.spnBankLib2.Enabled = False
+        Me.spnBankLib2.Location = New System.Drawing.Point(130, 69)
+        Me.spnBankLib2.Maximum = New Decimal(New Integer() {15, 0, 0, 0})
+        Me.spnBankLib2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.spnBankLib2.Name = "spnBankLib2"
+        Me.spnBankLib2.Size = New System.Drawing.Size(63, 21)
+        Me.spnBankLib2.TabIndex = 162
+        Me.spnBankLib2.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'chkBankLib1
         '
@@ -927,8 +927,8 @@ Partial Class frmMain
         '
         'grpEffectRelays
         '
-        Me.grpEffectRelays.Controls.Add(Me.chkEffectOnRelays)
-        Me.grpEffectRelays.Controls.Add(Me.chkEffectOffRelays)
+        Me.grpEffectRelays.Controls.Add(Me.optEffectOnRelays)
+        Me.grpEffectRelays.Controls.Add(Me.optEffectOffRelays)
         Me.grpEffectRelays.Controls.Add(Me.GroupBox11)
         Me.grpEffectRelays.Controls.Add(Me.GroupBox12)
         Me.grpEffectRelays.Controls.Add(Me.GroupBox13)
@@ -941,29 +941,29 @@ Partial Class frmMain
         Me.grpEffectRelays.Text = " Relays "
         Me.grpEffectRelays.Visible = False
         '
-        'chkEffectOnRelays
+        'optEffectOnRelays
         '
-        Me.chkEffectOnRelays.AutoSize = True
-        Me.chkEffectOnRelays.Location = New System.Drawing.Point(137, 19)
-        Me.chkEffectOnRelays.Name = "chkEffectOnRelays"
-        Me.chkEffectOnRelays.Size = New System.Drawing.Size(76, 19)
-        Me.chkEffectOnRelays.TabIndex = 68
-        Me.chkEffectOnRelays.Text = "Effect ON"
-        Me.ToolTip1.SetToolTip(Me.chkEffectOnRelays, "Relay states when effect is on")
-        Me.chkEffectOnRelays.UseVisualStyleBackColor = True
+        Me.optEffectOnRelays.AutoSize = True
+        Me.optEffectOnRelays.Location = New System.Drawing.Point(137, 19)
+        Me.optEffectOnRelays.Name = "optEffectOnRelays"
+        Me.optEffectOnRelays.Size = New System.Drawing.Size(76, 19)
+        Me.optEffectOnRelays.TabIndex = 68
+        Me.optEffectOnRelays.Text = "Effect ON"
+        Me.ToolTip1.SetToolTip(Me.optEffectOnRelays, "Relay states when effect is on")
+        Me.optEffectOnRelays.UseVisualStyleBackColor = True
         '
-        'chkEffectOffRelays
+        'optEffectOffRelays
         '
-        Me.chkEffectOffRelays.AutoSize = True
-        Me.chkEffectOffRelays.Checked = True
-        Me.chkEffectOffRelays.Location = New System.Drawing.Point(50, 19)
-        Me.chkEffectOffRelays.Name = "chkEffectOffRelays"
-        Me.chkEffectOffRelays.Size = New System.Drawing.Size(81, 19)
-        Me.chkEffectOffRelays.TabIndex = 67
-        Me.chkEffectOffRelays.TabStop = True
-        Me.chkEffectOffRelays.Text = "Effect OFF"
-        Me.ToolTip1.SetToolTip(Me.chkEffectOffRelays, "Relay states when effect is off")
-        Me.chkEffectOffRelays.UseVisualStyleBackColor = True
+        Me.optEffectOffRelays.AutoSize = True
+        Me.optEffectOffRelays.Checked = True
+        Me.optEffectOffRelays.Location = New System.Drawing.Point(50, 19)
+        Me.optEffectOffRelays.Name = "optEffectOffRelays"
+        Me.optEffectOffRelays.Size = New System.Drawing.Size(81, 19)
+        Me.optEffectOffRelays.TabIndex = 67
+        Me.optEffectOffRelays.TabStop = True
+        Me.optEffectOffRelays.Text = "Effect OFF"
+        Me.ToolTip1.SetToolTip(Me.optEffectOffRelays, "Relay states when effect is off")
+        Me.optEffectOffRelays.UseVisualStyleBackColor = True
         '
         'GroupBox11
         '
@@ -1398,7 +1398,7 @@ Partial Class frmMain
         Me.tabPedals.Controls.Add(Me.pnlPedalPanic)
         Me.tabPedals.Controls.Add(Me.chkPedalFullRange)
         Me.tabPedals.Controls.Add(Me.Label17)
-        Me.tabPedals.Controls.Add(Me.optPedalSendCcAfterPC)
+        Me.tabPedals.Controls.Add(Me.chkPedalSendLastValue)
         Me.tabPedals.Controls.Add(Me.Label7)
         Me.tabPedals.Controls.Add(Me.spnPedalDeadHeel)
         Me.tabPedals.Controls.Add(Me.Label6)
@@ -1474,16 +1474,16 @@ Partial Class frmMain
         Me.Label17.Text = "Pedals should be calibrated on the MFC itself, but if you know they operate from " &
     "fully off to fully on, you can set that here."
         '
-        'optPedalSendCcAfterPC
+        'chkPedalSendLastValue
         '
-        Me.optPedalSendCcAfterPC.AutoSize = True
-        Me.optPedalSendCcAfterPC.Location = New System.Drawing.Point(109, 159)
-        Me.optPedalSendCcAfterPC.Name = "optPedalSendCcAfterPC"
-        Me.optPedalSendCcAfterPC.Size = New System.Drawing.Size(129, 19)
-        Me.optPedalSendCcAfterPC.TabIndex = 91
-        Me.optPedalSendCcAfterPC.Text = "or Send Last Value"
-        Me.ToolTip1.SetToolTip(Me.optPedalSendCcAfterPC, "Check to send the last pedal value when changing patches")
-        Me.optPedalSendCcAfterPC.UseVisualStyleBackColor = True
+        Me.chkPedalSendLastValue.AutoSize = True
+        Me.chkPedalSendLastValue.Location = New System.Drawing.Point(109, 159)
+        Me.chkPedalSendLastValue.Name = "chkPedalSendLastValue"
+        Me.chkPedalSendLastValue.Size = New System.Drawing.Size(129, 19)
+        Me.chkPedalSendLastValue.TabIndex = 91
+        Me.chkPedalSendLastValue.Text = "or Send Last Value"
+        Me.ToolTip1.SetToolTip(Me.chkPedalSendLastValue, "Check to send the last pedal value when changing patches")
+        Me.chkPedalSendLastValue.UseVisualStyleBackColor = True
         '
         'Label7
         '
@@ -2607,7 +2607,7 @@ Partial Class frmMain
         Me.pnlBanks.ResumeLayout(False)
         Me.grpBankMsg.ResumeLayout(False)
         Me.grpBankMsg.PerformLayout()
-        CType(Me.SpnBankLib2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.spnBankLib2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.spnBankLib1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox9.ResumeLayout(False)
         Me.GroupBox9.PerformLayout()

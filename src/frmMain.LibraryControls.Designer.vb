@@ -28,7 +28,7 @@ Partial Class frmMain
     Friend WithEvents grpBankMsg As System.Windows.Forms.GroupBox
     Friend WithEvents spnBankLib1 As System.Windows.Forms.NumericUpDown
     Friend WithEvents chkBankLib1 As System.Windows.Forms.CheckBox
-    Friend WithEvents SpnBankLib2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents spnBankLib2 As System.Windows.Forms.NumericUpDown
     Friend WithEvents chkBankLib2 As System.Windows.Forms.CheckBox
     Friend WithEvents butLibrary As System.Windows.Forms.Button
     Friend WithEvents lstMfcVersion As System.Windows.Forms.ComboBox

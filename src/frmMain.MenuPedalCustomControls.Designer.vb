@@ -23,7 +23,7 @@ Partial Class frmMain
     Friend WithEvents AllBanksToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents chkPedalCcDisable As CheckBox
     Friend WithEvents spnPedalCcDisable As NumericUpDown
-    Friend WithEvents optPedalSendCcAfterPC As CheckBox
+    Friend WithEvents chkPedalSendLastValue As CheckBox
     Friend WithEvents spnPedalDeadHeel As NumericUpDown
     Friend WithEvents spnPedalDeadToe As NumericUpDown
     Friend WithEvents chkPedalSendCcAfterPC As CheckBox

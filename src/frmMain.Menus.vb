@@ -11,7 +11,7 @@ Partial Public Class frmMain
         Dim StrIn As String
         ' While True, each bad line prompts. Yes sets it False so later bad lines are skipped
         ' silently, and No aborts the read. A rejected line is never loaded either way.
-        Dim bContinueOnError As Boolean = True
+        Dim bAskOnError As Boolean = True
         Dim bAbortRead As Boolean = False
 
         If SaveIfDirty() Then
@@ -27,8 +27,8 @@ Partial Public Class frmMain
                     ' LoadDefaults sets instead of the previous file's values.
                     LoadDefaults()
                     Dim Index As Integer ' first address
-                    Dim JustAfter As Integer
-                    Dim ArrayIndex As Integer ' first address to be written to array
+                    Dim LastAddress As Integer
+                    Dim CharIndex As Integer ' position in the line of the next byte's hex digits
                     Using objFileIn As New StreamReader(OpenFileDialog1.FileName)
                     While objFileIn.Peek() <> -1
                         StrIn = (Trim(objFileIn.ReadLine()))
@@ -47,14 +47,14 @@ Partial Public Class frmMain
                                 ' this is a data line
                                 If Len(StrIn) < 13 Then
                                     ' not a data line - ignore
-                                    If Not bContinueOnError Then
+                                    If Not bAskOnError Then
                                         ' do nothing
                                     Else
                                         Dim yesno As DialogResult
                                         yesno = MessageBox.Show("Data line too short:" & vbLf & StrIn & vbLf & vbLf &
                                                                 "Continue, ignoring lines with errors?", My.Application.Info.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                                         If yesno = Windows.Forms.DialogResult.Yes Then
-                                            bContinueOnError = False
+                                            bAskOnError = False
                                         Else
                                             bAbortRead = True
                                             Exit While
@@ -62,14 +62,14 @@ Partial Public Class frmMain
                                     End If
                                 ElseIf Not (StrIn.Substring(7, 2) = "00") Then
                                     ' not a data line - ignore
-                                    If Not bContinueOnError Then
+                                    If Not bAskOnError Then
                                         ' do nothing
                                     Else
                                         Dim yesno As DialogResult
                                         yesno = MessageBox.Show("Not a data line:" & vbLf & StrIn & vbLf & vbLf &
                                                                 "Continue, ignoring lines with errors?", My.Application.Info.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                                         If yesno = Windows.Forms.DialogResult.Yes Then
-                                            bContinueOnError = False
+                                            bAskOnError = False
                                         Else
                                             bAbortRead = True
                                             Exit While
@@ -77,14 +77,14 @@ Partial Public Class frmMain
                                     End If
                                 ElseIf Not CheckSum(StrIn.Substring(1, Len(StrIn) - 3)).ToUpper = Microsoft.VisualBasic.Right(StrIn, 2).ToUpper Then
                                     ' not a data line - ignore
-                                    If Not bContinueOnError Then
+                                    If Not bAskOnError Then
                                         ' do nothing
                                     Else
                                         Dim yesno As DialogResult
                                         yesno = MessageBox.Show("Not a data line:" & vbLf & StrIn & vbLf & vbLf &
                                                                 "Continue, ignoring lines with errors?", My.Application.Info.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                                         If yesno = Windows.Forms.DialogResult.Yes Then
-                                            bContinueOnError = False
+                                            bAskOnError = False
                                         Else
                                             bAbortRead = True
                                             Exit While
@@ -92,14 +92,14 @@ Partial Public Class frmMain
                                     End If
                                 ElseIf Not CInt(Convert.ToByte(StrIn.Substring(1, 2), 16)) * 2 + 11 = Len(StrIn) Then
                                     ' not a data line - ignore
-                                    If Not bContinueOnError Then
+                                    If Not bAskOnError Then
                                         ' do nothing
                                     Else
                                         Dim yesno As DialogResult
                                         yesno = MessageBox.Show("Incorrect line length:" & vbLf & StrIn & vbLf & vbLf &
                                                                 "Continue, ignoring lines with errors?", My.Application.Info.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                                         If yesno = Windows.Forms.DialogResult.Yes Then
-                                            bContinueOnError = False
+                                            bAskOnError = False
                                         Else
                                             bAbortRead = True
                                             Exit While
@@ -112,26 +112,26 @@ Partial Public Class frmMain
                                     Index = Convert.ToByte(StrIn.Substring(3, 2), 16) * 256
                                     Index += Convert.ToByte(StrIn.Substring(5, 2), 16)
 
-                                    ' JustAfter is the last address the record covers, inclusive:
-                                    ' a 16-byte record at 240 gives 255.
-                                    JustAfter = Index + Convert.ToByte(StrIn.Substring(1, 2), 16) - 1
+                                    ' The last address the record covers: a 16-byte record at 240
+                                    ' gives 255.
+                                    LastAddress = Index + Convert.ToByte(StrIn.Substring(1, 2), 16) - 1
                                     ' Valid addresses run 0..2047.
-                                    If JustAfter > 2047 Then
+                                    If LastAddress > 2047 Then
                                         ' start beyond end of EEPROM address
-                                        If Not bContinueOnError Then
+                                        If Not bAskOnError Then
                                             ' do nothing
                                         Else
                                             Dim yesno As DialogResult
                                             yesno = MessageBox.Show("Data address past end of EEPROM:" & vbLf & StrIn & vbLf & vbLf &
                                                                     "Continue, ignoring lines with errors?", My.Application.Info.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                                             If yesno = Windows.Forms.DialogResult.Yes Then
-                                                bContinueOnError = False
+                                                bAskOnError = False
                                             Else
                                                 bAbortRead = True
                                                 Exit While
                                             End If
                                         End If
-                                    ElseIf Index = JustAfter And Index >= PedalAdcMin Then
+                                    ElseIf Index = LastAddress And Index >= PedalAdcMin Then
                                         ' some days there is no oasis...
                                         Select Case Index
                                             Case PedalAdcMin, PedalAdcMax
@@ -139,30 +139,30 @@ Partial Public Class frmMain
                                             Case PedalAdcMin + 1, PedalAdcMax + 1
                                                 PedalFullRange(1) = True
                                         End Select
-                                    ElseIf Index >= dMsgData0 And JustAfter < PedalAdcMin Then
+                                    ElseIf Index >= dMsgData0 And LastAddress < PedalAdcMin Then
                                         ' MsgData
-                                        ArrayIndex = 9
-                                        For i As Integer = Index To JustAfter
-                                            MsgData(i - dMsgData0) = Convert.ToByte(StrIn.Substring(ArrayIndex, 2), 16)
-                                            ArrayIndex += 2
+                                        CharIndex = 9
+                                        For i As Integer = Index To LastAddress
+                                            MsgData(i - dMsgData0) = Convert.ToByte(StrIn.Substring(CharIndex, 2), 16)
+                                            CharIndex += 2
                                         Next
-                                    ElseIf Index >= dMsgSize0 And JustAfter < dMsgData0 Then
+                                    ElseIf Index >= dMsgSize0 And LastAddress < dMsgData0 Then
                                         ' MsgSize
-                                        ArrayIndex = 9
-                                        For i As Integer = Index To JustAfter
-                                            MsgSize(i - dMsgSize0) = Convert.ToByte(StrIn.Substring(ArrayIndex, 2), 16)
-                                            ArrayIndex += 2
+                                        CharIndex = 9
+                                        For i As Integer = Index To LastAddress
+                                            MsgSize(i - dMsgSize0) = Convert.ToByte(StrIn.Substring(CharIndex, 2), 16)
+                                            CharIndex += 2
                                         Next
-                                    ElseIf JustAfter > UBound(Data) Then
+                                    ElseIf LastAddress > UBound(Data) Then
                                         ' these are addresses allowed in eeprom, but beyond the end of ours
-                                        If Not bContinueOnError Then
+                                        If Not bAskOnError Then
                                             ' do nothing
                                         Else
                                             Dim yesno As DialogResult
                                             yesno = MessageBox.Show("Data address past end of this version of settings:" & vbLf & StrIn & vbLf & vbLf &
                                                                     "Continue, ignoring lines with errors?", My.Application.Info.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                                             If yesno = Windows.Forms.DialogResult.Yes Then
-                                                bContinueOnError = False
+                                                bAskOnError = False
                                             Else
                                                 bAbortRead = True
                                                 Exit While
@@ -171,10 +171,10 @@ Partial Public Class frmMain
                                         ' read 5th thru the last 2 digits as hex (a pair) value
                                     Else
                                         ' standard data
-                                        ArrayIndex = 9
-                                        For i As Integer = Index To JustAfter
-                                            Data(i) = Convert.ToByte(StrIn.Substring(ArrayIndex, 2), 16)
-                                            ArrayIndex += 2
+                                        CharIndex = 9
+                                        For i As Integer = Index To LastAddress
+                                            Data(i) = Convert.ToByte(StrIn.Substring(CharIndex, 2), 16)
+                                            CharIndex += 2
                                         Next
                                     End If
                                 End If
@@ -268,64 +268,64 @@ Partial Public Class frmMain
         ' .FileName contains full path
         Dim CheckSumStr As String
         Dim sI As Integer ' Data index
-        Dim PrevInd As Integer  ' last page address
+        Dim LastInd As Integer  ' last address of the region
         Dim mfc As Integer
 
         mfc = lstMfcVersion.SelectedIndex
 
         ' 0..254 gives 16 records, the last one covering 240..254 with 15 bytes.
-        PrevInd = 254
+        LastInd = 254
         For sI = 0 To 254 Step 16
-            If SaveEep(sI, PrevInd, objFileOut, Data) Then Exit For
+            If SaveEep(sI, LastInd, objFileOut, Data) Then Exit For
         Next
 
         ' even though these are beyond the mapped RAM, we need to
         ' output ALL values.
         If mfc <> v1p5 Then
-            PrevInd = dBankRelay0 + 24
+            LastInd = dBankRelay0 + 24
             ' 255..279 is 25 bytes: a 16-byte record at 255 and a 9-byte one at 271.
             For sI = dBankRelay0 To dBankRelay0 + 24 Step 16
-                If SaveEep(sI, PrevInd, objFileOut, Data) Then Exit For
+                If SaveEep(sI, LastInd, objFileOut, Data) Then Exit For
             Next
         End If
 
-        PrevInd = 362
+        LastInd = 362
         For sI = dCcFx0 To 362 Step 16
-            If SaveEep(sI, PrevInd, objFileOut, Data) Then Exit For
+            If SaveEep(sI, LastInd, objFileOut, Data) Then Exit For
         Next
 
         If mfc <> v1p5 Then
-            PrevInd = 367
+            LastInd = 367
             For sI = dMeGroupFx12 To 367 Step 16
-                If SaveEep(sI, PrevInd, objFileOut, Data) Then Exit For
+                If SaveEep(sI, LastInd, objFileOut, Data) Then Exit For
             Next
         End If
 
-        PrevInd = 367 + 8
+        LastInd = 367 + 8
         For sI = dPedalCcNum To 367 + 8 Step 16
-            If SaveEep(sI, PrevInd, objFileOut, Data) Then Exit For
+            If SaveEep(sI, LastInd, objFileOut, Data) Then Exit For
         Next
 
         If mfc <> v1p5 Then
-            PrevInd = 393
+            LastInd = 393
             For sI = dPedalPanicVal To 393 Step 16
-                If SaveEep(sI, PrevInd, objFileOut, Data) Then Exit For
+                If SaveEep(sI, LastInd, objFileOut, Data) Then Exit For
             Next
         End If
 
-        ' The last region runs from dFlags11 (394) to PrevInd: 2 bytes for index 0 or 1, 3 for
-        ' index 2 and 28 for index 3. With no selection (-1), PrevInd stays 393 and nothing is
+        ' The last region runs from dFlags11 (394) to LastInd: 2 bytes for index 0 or 1, 3 for
+        ' index 2 and 28 for index 3. With no selection (-1), LastInd stays 393 and nothing is
         ' written here.
         Select Case mfc
             Case v1p1, v1p5
-                PrevInd = dWaitAfterPC
+                LastInd = dWaitAfterPC
             Case v2p1
-                PrevInd = dFlagsAxeFX
+                LastInd = dFlagsAxeFX
             Case v2p2
-                PrevInd = 393 + 28
+                LastInd = 393 + 28
         End Select
-        For sI = dFlags11 To PrevInd Step 16
-            If SaveEep(sI, PrevInd, objFileOut, Data) Then Exit For
+        For sI = dFlags11 To LastInd Step 16
+            If SaveEep(sI, LastInd, objFileOut, Data) Then Exit For
         Next
 
         'SysEx
@@ -577,7 +577,7 @@ Partial Public Class frmMain
         End If
     End Function
     Private Sub spnMidiChan_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles spnMidiChan.KeyDown, spnMidiPC.KeyDown,
-            spnMidiMSB.KeyDown, spnMidiLSB.KeyDown, spnBankLib1.KeyDown, SpnBankLib2.KeyDown,
+            spnMidiMSB.KeyDown, spnMidiLSB.KeyDown, spnBankLib1.KeyDown, spnBankLib2.KeyDown,
             spnCustom1.KeyDown, spnCustom2.KeyDown, spnCustom3.KeyDown, spnCustom4.KeyDown, spnCustom5.KeyDown, spnCustom6.KeyDown, spnCustomOff.KeyDown, spnCustomCcNum.KeyDown,
             spnEffectLibOn.KeyDown, spnEffectLibOff.KeyDown,
             spnEffectCCaNum.KeyDown, spnEffectCCaOn.KeyDown, spnEffectCCaOff.KeyDown,
@@ -593,7 +593,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub spnMidiChan_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles spnMidiChan.KeyUp, spnMidiPC.KeyUp,
-            spnMidiMSB.KeyUp, spnMidiLSB.KeyUp, spnBankLib1.KeyUp, SpnBankLib2.KeyUp,
+            spnMidiMSB.KeyUp, spnMidiLSB.KeyUp, spnBankLib1.KeyUp, spnBankLib2.KeyUp,
             spnCustom1.KeyUp, spnCustom2.KeyUp, spnCustom3.KeyUp, spnCustom4.KeyUp, spnCustom5.KeyUp, spnCustom6.KeyUp, spnCustomOff.KeyUp, spnCustomCcNum.KeyUp,
             spnEffectLibOn.KeyUp, spnEffectLibOff.KeyUp,
             spnEffectCCaNum.KeyUp, spnEffectCCaOn.KeyUp, spnEffectCCaOff.KeyUp,

@@ -306,8 +306,8 @@ Partial Public Class frmMain
         scrPatch.Value = 0
         scrBank.Value = 0
         scrEffect.Value = 0
-        chkEffectOffRelays.Checked = True
-        chkEffectOnRelays.Checked = False
+        optEffectOffRelays.Checked = True
+        optEffectOnRelays.Checked = False
         optPedal1.Checked = True
         optPedal2.Checked = False
         optCustomMsgA.Checked = True
@@ -399,7 +399,7 @@ Partial Public Class frmMain
         chkBankLib1.Checked = (bytVal And bit0to3)
         If chkBankLib1.Checked Then spnBankLib1.Value = (bytVal And bit0to3)
         chkBankLib2.Checked = (bytVal And bit4to7)
-        If chkBankLib2.Checked Then SpnBankLib2.Value = (bytVal And bit4to7) >> 4
+        If chkBankLib2.Checked Then spnBankLib2.Value = (bytVal And bit4to7) >> 4
         bSetData = True
     End Sub
     ''' <summary>
@@ -487,7 +487,7 @@ Partial Public Class frmMain
         ' DisplayEffect calls this routine while writes are disabled.
         bKeep = bSetData
         bSetData = False
-        If chkEffectOffRelays.Checked Then
+        If optEffectOffRelays.Checked Then
             bytValue = Data(dCcFx0 + (Effect * 6) + 4)
         Else
             bytValue = Data(dCcFx0 + (Effect * 6) + 5)
@@ -509,7 +509,7 @@ Partial Public Class frmMain
 
 
     ' Show effect's groups
-    Private Sub ShowMeGroups(intData As Byte, Nib As Integer)
+    Private Sub ShowMeGroups(bytData As Byte, Nib As Integer)
         Dim bytValue As Byte
         Dim bKeep As Boolean
 
@@ -518,9 +518,9 @@ Partial Public Class frmMain
         bKeep = bSetData
         bSetData = False
         If Nib = 0 Then
-            bytValue = intData And bit0to3
+            bytValue = bytData And bit0to3
         Else
-            bytValue = intData >> 4
+            bytValue = bytData >> 4
         End If
         chkMeGroup1.Checked = (bytValue And bit0)
         chkMeGroup2.Checked = (bytValue And bit1)
@@ -541,13 +541,13 @@ Partial Public Class frmMain
         If chkPedalCcNum.Checked Then
             spnPedalCcNum.Value = Data(dPedalCcNum + intPedal)
         End If
-        ' The value &HFE is a separate mode: it checks the option button, and the spinner is
+        ' The value &HFE is a separate mode: it checks Send Last Value, and the spinner is
         ' loaded only for values below bit7.
         chkPedalSendCcAfterPC.Checked = Data(dPedalAfterPC + intPedal) < bit7 Or Data(dPedalAfterPC + intPedal) = &HFE
         If chkPedalSendCcAfterPC.Checked And (Data(dPedalAfterPC + intPedal) < bit7) Then
             spnPedalSendCcAfterPC.Value = Data(dPedalAfterPC + intPedal)
         End If
-        optPedalSendCcAfterPC.Checked = Data(dPedalAfterPC + intPedal) = &HFE
+        chkPedalSendLastValue.Checked = Data(dPedalAfterPC + intPedal) = &HFE
 
         ' Deadband zones
         If Data(dPedalToeDead + intPedal) <= &H19 Then spnPedalDeadToe.Value = Data(dPedalToeDead + intPedal)
@@ -803,10 +803,10 @@ Partial Public Class frmMain
         spnBankLib1.Enabled = chkBankLib1.Checked
         SetData(dBankMidi0 + scrBank.Value, (Data(dBankMidi0 + scrBank.Value) And bit4to7) Or IIf(chkBankLib1.Checked, CInt(spnBankLib1.Value), 0))
     End Sub
-    Private Sub chkBankLib2_CheckedChanged(sender As Object, e As EventArgs) Handles chkBankLib2.CheckedChanged, SpnBankLib2.ValueChanged
+    Private Sub chkBankLib2_CheckedChanged(sender As Object, e As EventArgs) Handles chkBankLib2.CheckedChanged, spnBankLib2.ValueChanged
         ' The high nibble is the 2nd library message, 0 while unchecked.
-        SpnBankLib2.Enabled = chkBankLib2.Checked
-        SetData(dBankMidi0 + scrBank.Value, (Data(dBankMidi0 + scrBank.Value) And bit0to3) Or IIf(chkBankLib2.Checked, CInt(SpnBankLib2.Value) << 4, 0))
+        spnBankLib2.Enabled = chkBankLib2.Checked
+        SetData(dBankMidi0 + scrBank.Value, (Data(dBankMidi0 + scrBank.Value) And bit0to3) Or IIf(chkBankLib2.Checked, CInt(spnBankLib2.Value) << 4, 0))
     End Sub
 
     ' Effect
@@ -908,14 +908,14 @@ Partial Public Class frmMain
             SetData(EffectAddress(5), IIf(chkEffectCCbOn.Checked, spnEffectCCbOn.Value, 255))
         End If
     End Sub
-    Private Sub chkEffectOffRelays_CheckedChanged(sender As Object, e As EventArgs) Handles chkEffectOffRelays.CheckedChanged
+    Private Sub optEffectOffRelays_CheckedChanged(sender As Object, e As EventArgs) Handles optEffectOffRelays.CheckedChanged
         ShowEffectRelays()
     End Sub
     Private Sub optEffectRelay_CheckedChanged(sender As Object, e As EventArgs) Handles optEffectRelay1NC.CheckedChanged, optEffectRelay1Off.CheckedChanged,
             optEffectRelay1On.CheckedChanged, optEffectRelay2NC.CheckedChanged, optEffectRelay2Off.CheckedChanged, optEffectRelay2On.CheckedChanged,
             optEffectRelay3NC.CheckedChanged, optEffectRelay3Off.CheckedChanged, optEffectRelay3On.CheckedChanged,
             optEffectRelay4NC.CheckedChanged, optEffectRelay4Off.CheckedChanged, optEffectRelay4On.CheckedChanged
-        If sender.Checked Then SetRelay(EffectAddress(IIf(chkEffectOffRelays.Checked, 4, 5)), sender)
+        If sender.Checked Then SetRelay(EffectAddress(IIf(optEffectOffRelays.Checked, 4, 5)), sender)
     End Sub
     ' Effect modes, as DisplayEffect reads them
     Private Sub chkEffectMode_CheckedChanged(sender As Object, e As EventArgs) Handles chkEffectMomentary.CheckedChanged, chkEffectSendAfterPC.CheckedChanged,
@@ -960,13 +960,13 @@ Partial Public Class frmMain
         End If
     End Sub
     Private Sub chkPedalSendCcAfterPC_CheckedChanged(sender As Object, e As EventArgs) Handles chkPedalSendCcAfterPC.CheckedChanged,
-            optPedalSendCcAfterPC.CheckedChanged, spnPedalSendCcAfterPC.ValueChanged
+            chkPedalSendLastValue.CheckedChanged, spnPedalSendCcAfterPC.ValueChanged
         ' 255 while off, &HFE to send the last value, else the value
-        optPedalSendCcAfterPC.Enabled = chkPedalSendCcAfterPC.Checked
-        spnPedalSendCcAfterPC.Enabled = chkPedalSendCcAfterPC.Checked And Not optPedalSendCcAfterPC.Checked
+        chkPedalSendLastValue.Enabled = chkPedalSendCcAfterPC.Checked
+        spnPedalSendCcAfterPC.Enabled = chkPedalSendCcAfterPC.Checked And Not chkPedalSendLastValue.Checked
         If Not chkPedalSendCcAfterPC.Checked Then
             SetData(PedalAddress(dPedalAfterPC), 255)
-        ElseIf optPedalSendCcAfterPC.Checked Then
+        ElseIf chkPedalSendLastValue.Checked Then
             SetData(PedalAddress(dPedalAfterPC), &HFE)
         Else
             SetData(PedalAddress(dPedalAfterPC), spnPedalSendCcAfterPC.Value)

@@ -181,8 +181,8 @@ Partial Public Class frmMain
     Friend WithEvents optEffectRelay1On As System.Windows.Forms.RadioButton
     Friend WithEvents optEffectRelay1Off As System.Windows.Forms.RadioButton
     Friend WithEvents optEffectRelay1NC As System.Windows.Forms.RadioButton
-    Friend WithEvents chkEffectOnRelays As System.Windows.Forms.RadioButton
-    Friend WithEvents chkEffectOffRelays As System.Windows.Forms.RadioButton
+    Friend WithEvents optEffectOnRelays As System.Windows.Forms.RadioButton
+    Friend WithEvents optEffectOffRelays As System.Windows.Forms.RadioButton
     Friend WithEvents grpCustomRelays As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
     Friend WithEvents optCustomRelay4On As System.Windows.Forms.RadioButton

@@ -10,7 +10,7 @@ Public Class EffectTests
         f.spnEffectCCaOn.Value = 90
         f.chkEffectCCbRelays.Checked = True
         f.optEffectRelay1On.Checked = True
-        f.chkEffectOnRelays.Checked = True
+        f.optEffectOnRelays.Checked = True
         f.optEffectRelay4Off.Checked = True
         f.chkEffectMomentary.Checked = True
         f.chkMeGroup2.Checked = True
@@ -22,7 +22,7 @@ Public Class EffectTests
         f.scrEffect.Value = 2
         Assert.Equal({40D, 10D, 90D}, {f.spnEffectCCaNum.Value, f.spnEffectCCaOff.Value, f.spnEffectCCaOn.Value})
         Assert.True(f.chkEffectCCbRelays.Checked And f.optEffectRelay1On.Checked And f.optEffectRelay4NC.Checked)
-        f.chkEffectOnRelays.Checked = True
+        f.optEffectOnRelays.Checked = True
         Assert.True(f.optEffectRelay4Off.Checked And f.optEffectRelay1NC.Checked)
         Assert.True(f.chkEffectMomentary.Checked And f.chkMeGroup2.Checked)
         f.scrEffect.Value = 1

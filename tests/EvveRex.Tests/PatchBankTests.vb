@@ -33,7 +33,7 @@ Public Class PatchBankTests
         f.chkBankLib1.Checked = True
         f.spnBankLib1.Value = 3
         f.chkBankLib2.Checked = True
-        f.SpnBankLib2.Value = 12
+        f.spnBankLib2.Value = 12
         Dim bytes = Ui.SaveAndOpen(f)
         Assert.Equal(&H31, CInt(bytes(255 + 11)))
         Assert.Equal(&HC3, CInt(bytes(397 + 11)))
@@ -41,7 +41,7 @@ Public Class PatchBankTests
         f.scrBank.Value = 11
         Assert.True(f.optBankRelay1On.Checked And f.optBankRelay2Off.Checked And f.optBankRelay3NC.Checked And f.optBankRelay4NC.Checked)
         Assert.Equal(3D, f.spnBankLib1.Value)
-        Assert.Equal(12D, f.SpnBankLib2.Value)
+        Assert.Equal(12D, f.spnBankLib2.Value)
         f.Dispose()
     End Sub
 
@@ -57,7 +57,7 @@ Public Class PatchBankTests
         f.chkBankLib1.Checked = True
         f.spnBankLib1.Value = 3
         f.chkBankLib2.Checked = True
-        f.SpnBankLib2.Value = 12
+        f.spnBankLib2.Value = 12
         f.chkBankLib1.Checked = False
         Dim bytes = Ui.Saved(f)
         Assert.Equal(5 Or 128, CInt(bytes(5)))

@@ -6,7 +6,7 @@ Public Class PedalCustomTests
         f.optPedal2.Checked = True
         f.spnPedalCcNum.Value = 11
         f.chkPedalSendCcAfterPC.Checked = True
-        f.optPedalSendCcAfterPC.Checked = True
+        f.chkPedalSendLastValue.Checked = True
         f.spnPedalDeadToe.Value = 7
         f.chkPedalCcDisable.Checked = True
         f.spnPedalCcDisable.Value = 0
@@ -17,7 +17,7 @@ Public Class PedalCustomTests
 
         f.optPedal2.Checked = True
         Assert.Equal({11D, 7D, 5D, 0D}, {f.spnPedalCcNum.Value, f.spnPedalDeadToe.Value, f.spnPedalDeadHeel.Value, f.spnPedalCcDisable.Value})
-        Assert.True(f.optPedalSendCcAfterPC.Checked And f.chkPedalCcDisable.Checked And f.chkPedalFullRange.Checked)
+        Assert.True(f.chkPedalSendLastValue.Checked And f.chkPedalCcDisable.Checked And f.chkPedalFullRange.Checked)
         f.optPedal1.Checked = True
         Assert.Equal({7D, 5D}, {f.spnPedalCcNum.Value, f.spnPedalDeadToe.Value})
         Assert.False(f.chkPedalSendCcAfterPC.Checked Or f.chkPedalCcDisable.Checked Or f.chkPedalFullRange.Checked)
@@ -29,13 +29,13 @@ Public Class PedalCustomTests
         Dim f = Ui.NewForm()
         For Each want In {255, &HFE, 64}
             f.chkPedalSendCcAfterPC.Checked = want <> 255
-            f.optPedalSendCcAfterPC.Checked = want = &HFE
+            f.chkPedalSendLastValue.Checked = want = &HFE
             If want = 64 Then f.spnPedalSendCcAfterPC.Value = 64
             Assert.Equal(want, CInt(Ui.Saved(f)(370)))
             f.optPedal2.Checked = True
             f.optPedal1.Checked = True
             Assert.Equal(want <> 255, f.chkPedalSendCcAfterPC.Checked)
-            Assert.Equal(want = &HFE, f.optPedalSendCcAfterPC.Checked)
+            Assert.Equal(want = &HFE, f.chkPedalSendLastValue.Checked)
             Assert.Equal(want = 64, f.spnPedalSendCcAfterPC.Enabled)
         Next
         f.Dispose()
