@@ -3,8 +3,6 @@ Imports System.IO
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
 #Region " Menu Items "
 
     Private Sub MenuFileOpen()
@@ -31,7 +29,7 @@ Partial Public Class frmMain
                     Dim CharIndex As Integer ' position in the line of the next byte's hex digits
                     Using objFileIn As New StreamReader(OpenFileDialog1.FileName)
                     While objFileIn.Peek() <> -1
-                        StrIn = (Trim(objFileIn.ReadLine()))
+                        StrIn = Trim(objFileIn.ReadLine())
                         ' The end-of-file record stops reading, and anything after it is ignored.
                         If StrIn.ToUpper = ":00000001FF" Then
                             ' done with file!
@@ -90,7 +88,7 @@ Partial Public Class frmMain
                                             Exit While
                                         End If
                                     End If
-                                ElseIf Not CInt(Convert.ToByte(StrIn.Substring(1, 2), 16)) * 2 + 11 = Len(StrIn) Then
+                                ElseIf Not Convert.ToByte(StrIn.Substring(1, 2), 16) * 2 + 11 = Len(StrIn) Then
                                     ' not a data line - ignore
                                     If Not bAskOnError Then
                                         ' do nothing
@@ -205,8 +203,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MenuFileSave()
-        ' strFileNow starts as Nothing, which VB's = treats as equal to "", so the first save goes
-        ' through Save As.
+        ' Without a file name yet, Save goes through Save As.
         If strFileNow = "" Then
             MenuFileSaveAs()
         Else
@@ -411,7 +408,6 @@ Partial Public Class frmMain
 
     Private Function CheckSum(ByVal strHex As String) As String
         Dim CheckSumByte As Byte
-        Dim CheckSumStr As String
         Dim strByte As String
         Dim intByte As UInteger
         Dim iIndex As Integer
@@ -422,7 +418,6 @@ Partial Public Class frmMain
         ' An odd or empty hex string yields "", which never equals a record's last two digits, so
         ' on load such lines fail the checksum test.
         If iLen Mod 2 = 1 Or iLen = 0 Then
-            CheckSumStr = ""
             Return ""
         End If
 
@@ -440,8 +435,7 @@ Partial Public Class frmMain
 
         ' Two's complement of the byte sum, so all bytes of a record, including this one, add to 0
         ' mod 256. For "0107FC0000": 01+07+FC+00+00 = 104, kept as 04, and (04 Xor FF)+1 = FC.
-        CheckSumStr = Val2HexPair(((CheckSumByte Xor 255) + 1) And 255)
-        Return CheckSumStr
+        Return Val2HexPair(((CheckSumByte Xor 255) + 1) And 255)
     End Function
     ''' <summary>
     ''' Two uppercase hex digits, zero-padded, so 7 gives "07". Values above 255 keep only their

@@ -5,9 +5,6 @@ Option Explicit On
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Compile-time constant, so changing it needs a rebuild and cannot be switched at run time.
-    ''' </summary>
     Const IS_BETA As Boolean = True
 
     ''' <summary>
@@ -21,20 +18,13 @@ Partial Public Class frmMain
     Const bit4 As Integer = 16
     Const bit5 As Integer = 32
     Const bit6 As Integer = 64
-    ''' <summary>
-    ''' bit7 = 128 is the top bit of a byte, so these eight masks cover every bit of one Data
-    ''' element and no more.
-    ''' </summary>
     Const bit7 As Integer = 128
     ' Masks of several bits: the low nibble, the high nibble and the seven bits of a MIDI value.
     Const bit0to3 As Integer = &HF
     Const bit4to7 As Integer = &HF0
     Const bit0to6 As Integer = &H7F
 
-    ''' <summary>
-    ''' The four values run 0 to 3 in the order listed, so any code comparing them by size depends
-    ''' on this order being kept.
-    ''' </summary>
+    ' The MFC versions' indexes in lstMfcVersion
     Const v1p1 As Integer = 0
     Const v1p5 As Integer = 1
     Const v2p1 As Integer = 2
@@ -128,11 +118,7 @@ Partial Public Class frmMain
     ''' </summary>
     Const dBankMidi0                As Integer = 397
 
-    ''' <summary>
-    ''' Declared without bounds, so it is Nothing until dimensioned. Each element holds 0 to 255.
-    ''' With Option Strict Off, an Integer outside that range assigned here throws OverflowException
-    ''' instead of wrapping.
-    ''' </summary>
+    ' The settings, by the offsets above
     Dim Data() As Byte
     ' Sizes of the 15 library messages, and their bytes packed in order.
     Dim MsgSize(14) As Byte
